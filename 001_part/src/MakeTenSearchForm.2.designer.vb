@@ -1,0 +1,49 @@
+Partial Class MakeTenSearchForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GcLabelLv As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents MessageLabel As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcShapeHome As GrapeCity.Win.Buttons.GcShapeButton
+    Friend WithEvents GcButtonDecide As GrapeCity.Win.Buttons.GcShapeButton
+    Friend WithEvents GcL99 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL98 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL97 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL96 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL95 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL94 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL93 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL92 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL91 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcLL9 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL89 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL88 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL87 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL86 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL85 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL84 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL83 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL82 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL81 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcLL8 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL79 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL78 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL77 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL76 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL75 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL74 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL73 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL72 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL71 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcLL7 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL69 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL68 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL67 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL66 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL65 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL64 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL63 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL62 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL61 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcLL6 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcL59 As GrapeCity.Win.Buttons.GcLabel
+End Class

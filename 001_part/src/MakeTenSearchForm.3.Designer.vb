@@ -1,0 +1,49 @@
+Partial Class MakeTenSearchForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents AnswerLabel58 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel57 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel56 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel55 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel54 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel53 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel52 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel51 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PlainLabel5 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel49 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel48 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel47 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel46 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel45 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel44 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel43 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel42 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel41 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PlainLabel4 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel39 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel38 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel37 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel36 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel35 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel34 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel33 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel32 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel31 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PlainLabel3 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel29 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel28 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel27 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel26 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel25 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel24 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel23 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel22 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel21 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PlainLabel2 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel19 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel18 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel17 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel16 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents AnswerLabel15 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PlainLabelT9 As GrapeCity.Win.Buttons.GcLabel
+End Class

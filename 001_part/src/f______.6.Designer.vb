@@ -1,0 +1,66 @@
+Partial Class f演習九九トレ
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PracticeLabel38 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel37 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel36 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel35 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel34 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel33 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel32 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel31 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel20 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel29 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel28 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel27 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel26 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel25 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel24 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel23 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel22 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcShortcut1 As GrapeCity.Win.Editors.GcShortcut
+    Public WithEvents NumberInput As GrapeCity.Win.Editors.GcNumber
+
+    Friend WithEvents PracticeLabel21 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel10 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel19 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel18 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel17 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel16 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel15 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel14 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel13 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel12 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents PracticeLabel11 As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents InfoLabel3 As Label
+    Friend WithEvents InfoLabel2 As Label
+    Friend WithEvents InfoLabel1 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents NumberLabel2 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents NumberLabel1 As Label
+    Friend WithEvents GcShape As GrapeCity.Win.Buttons.GcShapeButton
+    Friend WithEvents GcShapeHome As GrapeCity.Win.Buttons.GcShapeButton
+    Friend WithEvents GcLabelBatu As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcLabelMaru As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcButtonCalculatorDel As GrapeCity.Win.Buttons.GcShapeButton
+    Friend WithEvents GcButtonCalculator As GrapeCity.Win.Buttons.GcShapeButton
+    Friend WithEvents GcButtonCalculator9 As GrapeCity.Win.Buttons.GcShapeButton
+    Friend WithEvents GcButtonCalculator8 As GrapeCity.Win.Buttons.GcShapeButton
+    Friend WithEvents GcButtonCalculator7 As GrapeCity.Win.Buttons.GcShapeButton
+    Friend WithEvents GcButtonCalculator6 As GrapeCity.Win.Buttons.GcShapeButton
+    Friend WithEvents GcButtonCalculator5 As GrapeCity.Win.Buttons.GcShapeButton
+    Friend WithEvents GcButtonCalculator4 As GrapeCity.Win.Buttons.GcShapeButton
+    Friend WithEvents GcButtonCalculator3 As GrapeCity.Win.Buttons.GcShapeButton
+    Friend WithEvents GcButtonCalculator2 As GrapeCity.Win.Buttons.GcShapeButton
+    Friend WithEvents GcButtonCalculator1 As GrapeCity.Win.Buttons.GcShapeButton
+    Friend WithEvents GcButtonCalculatorPoint As GrapeCity.Win.Buttons.GcShapeButton
+    Friend WithEvents GcButtonCalculator0 As GrapeCity.Win.Buttons.GcShapeButton
+    Friend WithEvents GcButtonCalculatorMminus As GrapeCity.Win.Buttons.GcShapeButton
+    Friend WithEvents Lname As Label
+    Friend WithEvents GcLabel As GrapeCity.Win.Buttons.GcLabel
+    Friend WithEvents GcButtonEnd As GrapeCity.Win.Buttons.GcShapeButton
+    Friend WithEvents ResultPicture3 As PictureBox
+    Friend WithEvents ResultPicture2 As PictureBox
+    Friend WithEvents ResultPicture1 As PictureBox
+End Class
