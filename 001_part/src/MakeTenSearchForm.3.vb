@@ -1,9 +1,9 @@
 Partial Public Class MakeTenSearchForm
     Inherits System.Windows.Forms.Form
 
-    Private _tiles As Object()
-    Private _choices As Object()
-    Private LAnswer As Object(,)
+    Private _tiles(9) As Object
+    Private _choices(9) As Object
+    Private LAnswer(9, 9) As Object
 
 #Region "タイムの表示"
     Private Sub タイム表示()
@@ -340,7 +340,7 @@ Partial Public Class MakeTenSearchForm
 #End Region
 
 #Region "解答クリック"
-    Private Sub GcLAnswer_Click(sender As Object, e As EventArgs) Handles GcL11.Click, GcL12.Click, GcL13.Click, GcL14.Click, GcL15.Click, GcL16.Click, GcL17.Click, GcL18.Click, GcL19.Click, GcL21.Click, GcL22.Click, GcL23.Click, GcL24.Click, GcL25.Click, GcL26.Click, GcL27.Click, GcL28.Click, GcL29.Click, GcL31.Click, GcL32.Click, GcL33.Click, GcL34.Click, GcL35.Click, GcL36.Click, GcL37.Click, GcL38.Click, GcL39.Click, GcL41.Click, GcL42.Click, GcL43.Click, GcL44.Click, GcL45.Click, GcL46.Click, GcL47.Click, GcL48.Click, GcL49.Click, GcL51.Click, GcL52.Click, GcL53.Click, GcL54.Click, GcL55.Click, GcL56.Click, GcL57.Click, GcL58.Click, GcL59.Click, GcL61.Click, GcL62.Click, GcL63.Click, GcL64.Click, GcL65.Click, GcL66.Click, GcL67.Click, GcL68.Click, GcL69.Click, GcL71.Click, GcL72.Click, GcL73.Click, GcL74.Click, GcL75.Click, GcL76.Click, GcL77.Click, GcL78.Click, GcL79.Click, GcL81.Click, GcL82.Click, GcL83.Click, GcL84.Click, GcL85.Click, GcL86.Click, GcL87.Click, GcL88.Click, GcL89.Click, GcL91.Click, GcL92.Click, GcL93.Click, GcL94.Click, GcL95.Click, GcL96.Click, GcL97.Click, GcL98.Click, GcL99.Click
+    Private Sub GcLAnswer_Click(sender As Object, e As EventArgs) Handles AnswerCell11.Click, AnswerCell12.Click, AnswerCell13.Click, AnswerCell14.Click, AnswerLabel15.Click, AnswerLabel16.Click, AnswerLabel17.Click, AnswerLabel18.Click, AnswerLabel19.Click, AnswerLabel21.Click, AnswerLabel22.Click, AnswerLabel23.Click, AnswerLabel24.Click, AnswerLabel25.Click, AnswerLabel26.Click, AnswerLabel27.Click, AnswerLabel28.Click, AnswerLabel29.Click, AnswerLabel31.Click, AnswerLabel32.Click, AnswerLabel33.Click, AnswerLabel34.Click, AnswerLabel35.Click, AnswerLabel36.Click, AnswerLabel37.Click, AnswerLabel38.Click, AnswerLabel39.Click, AnswerLabel41.Click, AnswerLabel42.Click, AnswerLabel43.Click, AnswerLabel44.Click, AnswerLabel45.Click, AnswerLabel46.Click, AnswerLabel47.Click, AnswerLabel48.Click, AnswerLabel49.Click, AnswerLabel51.Click, AnswerLabel52.Click, AnswerLabel53.Click, AnswerLabel54.Click, AnswerLabel55.Click, AnswerLabel56.Click, AnswerLabel57.Click, AnswerLabel58.Click, GcL59.Click, GcL61.Click, GcL62.Click, GcL63.Click, GcL64.Click, GcL65.Click, GcL66.Click, GcL67.Click, GcL68.Click, GcL69.Click, GcL71.Click, GcL72.Click, GcL73.Click, GcL74.Click, GcL75.Click, GcL76.Click, GcL77.Click, GcL78.Click, GcL79.Click, GcL81.Click, GcL82.Click, GcL83.Click, GcL84.Click, GcL85.Click, GcL86.Click, GcL87.Click, GcL88.Click, GcL89.Click, GcL91.Click, GcL92.Click, GcL93.Click, GcL94.Click, GcL95.Click, GcL96.Click, GcL97.Click, GcL98.Click, GcL99.Click
 
         '時間計測中なら
         If Timer1.Enabled Then

@@ -56,13 +56,12 @@ Partial Public Class MakeTenSearchForm
     ''' An Integer field starts at 0 for each new instance of the form.
     ''' </summary>
     Dim inCnt As Integer
-    Dim _numbers() As Integer
+    Dim _numbers(9) As Integer
 
     ''' <summary>
-    ''' This stays Nothing until a Stopwatch is assigned. It measures elapsed time by itself, apart
-    ''' from how often Timer1 raises Tick.
+    ''' It measures elapsed time by itself, apart from how often Timer1 raises Tick.
     ''' </summary>
-    Private _stopwatch As Stopwatch
+    Private _stopwatch As New Stopwatch
 
     ''' <summary>
     ''' ArrayList stores every item as Object. Values read back need a conversion, and a wrong item

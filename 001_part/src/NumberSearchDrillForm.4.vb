@@ -182,13 +182,13 @@ Partial Public Class NumberSearchDrillForm
     Private Sub GcLAnswer_Click(sender As Object, e As EventArgs) Handles _
         GcL11.Click, GcL12.Click, GcL13.Click, GcL14.Click, GcL15.Click, GcL16.Click, GcL17.Click, GcL18.Click, GcL19.Click,
         GcL21.Click, GcL22.Click, GcL23.Click, GcL24.Click, GcL25.Click, GcL26.Click, GcL27.Click, GcL28.Click, GcL29.Click,
-        GcL31.Click, GcL32.Click, GcL33.Click, GcL34.Click, GcL35.Click, GcL36.Click, GcL37.Click, GcL38.Click, GcL39.Click,
-        GcL41.Click, GcL42.Click, GcL43.Click, GcL44.Click, GcL45.Click, GcL46.Click, GcL47.Click, GcL48.Click, GcL49.Click,
-        GcL51.Click, GcL52.Click, GcL53.Click, GcL54.Click, GcL55.Click, GcL56.Click, GcL57.Click, GcL58.Click, GcL59.Click,
-        GcL61.Click, GcL62.Click, GcL63.Click, GcL64.Click, GcL65.Click, GcL66.Click, GcL67.Click, GcL68.Click, GcL69.Click,
-        GcL71.Click, GcL72.Click, GcL73.Click, GcL74.Click, GcL75.Click, GcL76.Click, GcL77.Click, GcL78.Click, GcL79.Click,
-        GcL81.Click, GcL82.Click, GcL83.Click, GcL84.Click, GcL85.Click, GcL86.Click, GcL87.Click, GcL88.Click, GcL89.Click,
-        GcL91.Click, GcL92.Click, GcL93.Click, GcL94.Click, GcL95.Click, GcL96.Click, GcL97.Click, GcL98.Click, GcL99.Click
+        AnswerLabel31.Click, AnswerLabel32.Click, AnswerLabel33.Click, AnswerLabel34.Click, AnswerLabel35.Click, AnswerLabel36.Click, AnswerLabel37.Click, GcL38.Click, GcL39.Click,
+        AnswerLabel41.Click, AnswerLabel42.Click, AnswerLabel43.Click, AnswerLabel44.Click, AnswerLabel45.Click, AnswerLabel46.Click, AnswerLabel47.Click, AnswerLabel48.Click, AnswerLabel49.Click,
+        AnswerLabel51.Click, AnswerLabel52.Click, AnswerLabel53.Click, AnswerLabel54.Click, AnswerLabel55.Click, AnswerLabel56.Click, AnswerLabel57.Click, AnswerLabel58.Click, AnswerLabel59.Click,
+        AnswerLabel61.Click, AnswerLabel62.Click, AnswerLabel63.Click, AnswerLabel64.Click, AnswerLabel65.Click, AnswerLabel66.Click, AnswerLabel67.Click, AnswerLabel68.Click, AnswerLabel69.Click,
+        AnswerLabel71.Click, AnswerLabel72.Click, AnswerLabel73.Click, AnswerLabel74.Click, AnswerLabel75.Click, AnswerLabel76.Click, AnswerLabel77.Click, AnswerLabel78.Click, AnswerLabel79.Click,
+        AnswerLabel81.Click, AnswerLabel82.Click, AnswerLabel83.Click, AnswerLabel84.Click, AnswerLabel85.Click, AnswerLabel86.Click, AnswerLabel87.Click, AnswerLabel88.Click, AnswerLabel89.Click,
+        AnswerLabel91.Click, AnswerLabel92.Click, AnswerLabel93.Click, AnswerLabel94.Click, AnswerLabel95.Click, AnswerLabel96.Click, AnswerLabel97.Click, AnswerLabel98.Click, AnswerLabel99.Click
 
         ' The timer runs only between start and grading, so clicks at other times are ignored.
         If Timer1.Enabled = False Then Exit Sub

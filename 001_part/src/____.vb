@@ -162,7 +162,7 @@ Public Class fログイン
     End Sub
 
     Private Sub fログイン_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim loginGuid As Guid = Guid.NewGuid()
+        Dim loginGuid As Guid = System.Guid.NewGuid()
 
 
       

@@ -310,7 +310,7 @@ Partial Public Class f演習
     Private Sub GcLabelDebug_Click(ByVal sender As Object, ByVal e As EventArgs) Handles GcLabelDebug.Click
 
     End Sub
-    Private Sub PicOu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PicOu.Click
+    Private Sub PicOu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CircleMarkPicture.Click
 
 
     End Sub

@@ -364,7 +364,7 @@ Partial Public Class f九九トレ
 
     End Sub
 
-    Private Sub DTtts1_Load(sender As Object, e As EventArgs) Handles DTtts1.Load
+    Private Sub DTtts1_Load(sender As Object, e As EventArgs) Handles Speaker.Load
 
     End Sub
 
@@ -372,7 +372,7 @@ Partial Public Class f九九トレ
     ''' Input and timing start only when the speech has finished, so listening time is never
     ''' counted.
     ''' </summary>
-    Private Sub DTtts1_EndStream(sender As Object, e As CreateSystem.DTalker.DTtts.EndStreamEventArgs) Handles DTtts1.EndStream
+    Private Sub DTtts1_EndStream(sender As Object, e As CreateSystem.DTalker.DTtts.EndStreamEventArgs) Handles Speaker.EndStream
         GcShape.Enabled = False
         GcShape.Refresh()
 

@@ -19,19 +19,14 @@ Partial Public Class f九九トレ
     Friend WithEvents GcLabel2 As GrapeCity.Win.Buttons.GcLabel
     Friend WithEvents GcLline4 As GrapeCity.Win.Buttons.GcLabel
 
-    ''' <summary>
-    ''' This array is Nothing until it is assigned. Code that loops over it before then throws a
-    ''' NullReferenceException instead of doing nothing.
-    ''' </summary>
     Dim all() As Control
     Private inCnt As Integer
-    Private LAnswer(,) As Object
-    Private _choices() As Integer
+    Private LAnswer(9, 9) As Object
+    Private _choices(10) As Integer
     ''' <summary>
-    ''' This times a round. It stays Nothing until a Stopwatch is created, so a start, stop or
-    ''' elapsed call before that point throws.
+    ''' This times a round.
     ''' </summary>
-    Private sw As Stopwatch
+    Private sw As New Stopwatch
     ''' <summary>
     ''' The question count starts at 0 with the form. Any rate computed from this count and the
     ''' correct count has to handle zero questions, because Integer division by zero throws and
@@ -57,10 +52,9 @@ Partial Public Class f九九トレ
 
     Private wRetu As Integer       ' 列
     ''' <summary>
-    ''' The elements are Strings and the array is Nothing until dimensioned. Numeric use needs a
-    ''' conversion, and indexes outside the dimensioned bounds throw.
+    ''' The elements are Strings. Numeric use needs a conversion.
     ''' </summary>
-    Private wKuku(,) As String
+    Private wKuku(99, 4) As String
     ''' <summary>
     ''' ArrayList stores items as Object. Values read back must be cast to their real type, and
     ''' value types are boxed when they are added.

@@ -32,20 +32,16 @@ Partial Public Class f演習九九トレ
     ''' </summary>
     Dim inCnt As Integer
     ''' <summary>
-    ''' A two-dimensional Object array, Nothing until it is ReDimmed or assigned. Option Strict is
-    ''' Off in this file, so reads from it are late-bound and a wrong element type only fails at run
-    ''' time. ReDim Preserve can resize only the last dimension.
+    ''' A two-dimensional Object array. Option Strict is Off in this file, so reads from it are
+    ''' late-bound and a wrong element type only fails at run time.
     ''' </summary>
-    Dim LAnswer As Object(,)
+    Dim LAnswer(9, 9) As Object
+    Dim _numbers(9) As Integer
     ''' <summary>
-    ''' Nothing until assigned, so indexing it first throws NullReferenceException.
+    ''' Elapsed keeps adding across Stop and Start, so a new session must Reset or Restart it, or
+    ''' the earlier time is carried over.
     ''' </summary>
-    Dim _numbers As Integer()
-    ''' <summary>
-    ''' Nothing until a Stopwatch is created. Elapsed keeps adding across Stop and Start, so a new
-    ''' session must Reset or Restart it, or the earlier time is carried over.
-    ''' </summary>
-    Dim _stopwatch As System.Diagnostics.Stopwatch
+    Dim _stopwatch As New System.Diagnostics.Stopwatch
     ''' <summary>
     ''' Starts at 0 when the form is created. Nothing in the declaration clears it between sessions
     ''' on the same instance.
@@ -59,11 +55,7 @@ Partial Public Class f演習九九トレ
     Dim wIflg As Boolean
     Dim _tableRow As Integer
     Dim wRetu As Integer
-    ''' <summary>
-    ''' Nothing until allocated. After ReDim the elements are Nothing rather than strings, and ReDim
-    ''' Preserve can change only the second bound.
-    ''' </summary>
-    Dim _kukuProblems As String(,)
+    Dim _kukuProblems(99, 4) As String
     ''' <summary>
     ''' ArrayList stores every element as Object, so value types are boxed and each read needs a
     ''' cast. Under Option Strict Off a wrong cast surfaces only at run time.

@@ -418,11 +418,11 @@ Public Class f演習コンテンツ
             Case 31      'すうトレ５さがし
                 gMkbn = 1
                 gLOG_Sccd = gMkbn
-                f演習すうトレ５さがし.Show()
+                PracticeSearchForm.Show()
             Case 32      'すうトレ１０さがし
                 gMkbn = 2
                 gLOG_Sccd = gMkbn
-                f演習すうトレ１０さがし.Show()
+                MakeTenSearchForm.Show()
             Case 33      'すうトレともだち
                 gMkbn = 3
                 gLOG_Sccd = gMkbn

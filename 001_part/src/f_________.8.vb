@@ -147,9 +147,9 @@ Public Class fすうトレコンテンツ
 
         Select Case (CType(sender, Button).Tag)
             Case 1
-                fすうトレ５さがし.Show()
+                NumberSearch5Form.Show()
             Case 2
-                fすうトレ１０さがし.Show()
+                NumberSearchDrillForm.Show()
             Case 3
                 fすうトレともだち.Show()
             Case 4

@@ -141,14 +141,14 @@ Public Class f更新処理
 
     End Sub
     Private Sub version取得()
-        mDB.Connect_Data()
+        Database.Connect_Data()
         Fversion = "0.0.0.0"
         Dim sSql As String = ""
         sSql = sSql & " SELECT        KAN_Version" & Kbn & " AS E_Version, KAN_AppURL" & Kbn & " AS E_AppURL"
         sSql = sSql & " FROM          [管理ﾌｧｲﾙ]"
         sSql = sSql & " WHERE         KAN_No = 1"
 
-        Dim cmd As New OleDbCommand(sSql, mDB.dbCon)
+        Dim cmd As New OleDbCommand(sSql, Database.DbConnection)
         Try
             Dim reader As OleDbDataReader = cmd.ExecuteReader
             Do While reader.Read
@@ -158,7 +158,7 @@ Public Class f更新処理
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
-        mDB.Close_Data()
+        Database.Close_Data()
     End Sub
 
     Private Sub Bend_Click(sender As Object, e As EventArgs)
