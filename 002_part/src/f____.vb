@@ -125,7 +125,7 @@ Public Class f更新処理
         Select Case Kbn
             Case 1
                 'デジそろ
-                FNexe = Directory.GetCurrentDirectory() + "\デジそろ.exe"
+                FNexe = Path.Combine(Directory.GetCurrentDirectory(), "デジそろ.exe")
                 Timer1.Enabled = True
             Case 2
                 'デジそろマネージャー
