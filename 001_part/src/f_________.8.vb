@@ -123,7 +123,38 @@ Public Class fすうトレコンテンツ
         Me.Close()
     End Sub
     Private Sub PG処理()
+        OBBt(1) = LevelButton1
+        OBBt(2) = LevelButton2
+        OBBt(3) = LevelButton3
+        OBBt(4) = LevelButton4
+        OBBt(5) = LevelButton5
+        OBBt(6) = LevelButton6
+        OBBt(7) = LevelButton7
+        OBBt(8) = LevelButton8
+        OBBt(9) = LevelButton9
+        OBBt(10) = LevelButton10
+        OBBt(11) = LevelButton11
+        OBBt(12) = LevelButton12
+        OBBt(13) = LevelButton13
 
+        OBPic(1) = CountIcon1
+        OBPic(2) = CountIcon2
+        OBPic(3) = CountIcon3
+        OBPic(4) = CountIcon4
+        OBPic(5) = CountIcon5
+        OBPic(6) = CountIcon6
+        OBPic(7) = CountIcon7
+        OBPic(8) = CountIcon8
+        OBPic(9) = CountIcon9
+        OBPic(10) = CountIcon10
+        OBPic(11) = CountIcon11
+        OBPic(12) = CountIcon12
+        OBPic(13) = CountIcon13
+
+        ' A button's Tag is the drill kind it opens (gMkbn), which is SUD_Kbn in [すうﾄﾚ進捗ﾃﾞｰﾀ].
+        For i = 1 To 13
+            Ekbn(i) = CInt(OBBt(i).Tag)     'すうトレ区分をセット
+        Next
     End Sub
 
     Private Sub ボタン表示処理()
@@ -131,7 +162,35 @@ Public Class fすうトレコンテンツ
     End Sub
 
     Private Sub 合格処理()
-
+        Dim sql As String
+        Connect_Data()
+        ' A drill is passed when its best time is set (not 0) and within SUT_Time1, as the
+        ' drills judge it in their ベストチェック.
+        sql = ""
+        sql &= " SELECT        SUD_Kbn"
+        sql &= " FROM          [すうﾄﾚ進捗ﾃﾞｰﾀ] INNER JOIN [すうﾄﾚﾏｽﾀｰ] ON SUT_Kbn = SUD_Kbn"
+        sql &= " WHERE         SUD_Hid = ?"
+        sql &= "               AND SUD_Sid = ?"
+        sql &= "               AND SUD_Uid = ?"
+        sql &= "               AND SUD_Time <> 0"
+        sql &= "               AND SUD_Time <= SUT_Time1"
+        Dim com As New OleDb.OleDbCommand(sql, DbConnection)
+        com.Parameters.AddWithValue("?", If(gHId, ""))
+        com.Parameters.AddWithValue("?", If(gSId, ""))
+        com.Parameters.AddWithValue("?", If(gUId, ""))
+        Try
+            Dim dr As OleDb.OleDbDataReader = com.ExecuteReader()
+            Do While dr.Read = True
+                For i = 1 To 13
+                    If Ekbn(i) = CInt(dr("SUD_Kbn")) Then
+                        OBPic(i).Visible = True
+                    End If
+                Next
+            Loop
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        Close_Data()
     End Sub
 
     Private Sub BLv_Click(sender As Object, e As EventArgs) Handles LevelButton8.Click, LevelButton7.Click, LevelButton6.Click,
