@@ -124,6 +124,7 @@ Partial Public Class f九九トレ
                     Case 30     '//   １～９ 　実習　？（かけざんかちょうせん）
                         gMkbn = CType(wDan + 20, Integer)
                 End Select
+                ベストチェック()
                 Set_進捗すうトレ()
                 gMkbn = wMk
 

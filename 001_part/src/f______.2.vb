@@ -129,6 +129,7 @@ Partial Public Class f九九ます計算
                 GcLBTime.Tag = GcLTime.Tag
                 gBTime = GcLTime.Tag
 
+                ベストチェック()
                 Set_進捗すうトレ()
             End If
 

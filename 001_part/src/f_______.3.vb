@@ -446,6 +446,7 @@ Public Class fすうトレ十ます
                 GcLBTime.Text = GcLTime.Text
                 GcLBTime.Tag = GcLTime.Tag
                 gBTime = GcLTime.Tag
+                Call ベストチェック()
                 Call Set_進捗すうトレ()
             End If
             ベストチェック()

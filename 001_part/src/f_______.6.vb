@@ -336,6 +336,7 @@ Partial Public Class fすうトレ百ます
                 GcLBTime.Text = GcLTime.Text
                 GcLBTime.Tag = GcLTime.Tag
                 mデジそろ.gBTime = GcLTime.Tag
+                ベストチェック()
                 mSoroban.Set_進捗すうトレ()
             End If
 

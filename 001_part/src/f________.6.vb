@@ -400,6 +400,7 @@ Partial Public Class fすうトレともだち
                 GcLBTime.Text = GcLTime.Text
                 GcLBTime.Tag = GcLTime.Tag
                 gBTime = GcLTime.Tag
+                Call ベストチェック()
                 Call Set_進捗すうトレ()
             End If
 

@@ -431,6 +431,7 @@ Public Class fすうトレたりないかず
                 GcLBTime.Tag = GcLTime.Tag
                 gBTime = CDec(GcLTime.Tag)
                 GcLM4.Text = "しんきろく！"
+                Call ベストチェック()
                 Call Set_進捗すうトレ()
             End If
             ' Akbn 1 marks a finished round and stores its time. Leaving early with answers logged
