@@ -359,6 +359,7 @@ Partial Public Class fすうトレともだち
             _stopwatch.Stop()
             Dim kbn As Boolean = True
             wPage = 1
+            Call 解答表示()
             Timer1.Enabled = False
             ' Mcnt is wMax + 1 here, so this clears slot 10, the last question of the last page.
             Call InputColor(Mcnt - 1, False)
