@@ -610,6 +610,7 @@ Partial Public Class fすうトレ百ます
         CounterLabel3.Visible = False
 
         GcLBTime.Text = "0.00秒"
+        GcLBTime.Tag = 0
 
         mSoroban.Set_進捗すうトレ()
 
