@@ -336,6 +336,7 @@ Partial Public Class fすうトレ百ます
                 GcLBTime.Text = GcLTime.Text
                 GcLBTime.Tag = GcLTime.Tag
                 mデジそろ.gBTime = GcLTime.Tag
+                ベストチェック()
                 mSoroban.Set_進捗すうトレ()
             End If
 
@@ -609,6 +610,7 @@ Partial Public Class fすうトレ百ます
         CounterLabel3.Visible = False
 
         GcLBTime.Text = "0.00秒"
+        GcLBTime.Tag = 0
 
         mSoroban.Set_進捗すうトレ()
 
