@@ -84,6 +84,7 @@ Public Class PracticeDrillTests
         Assert.Equal(1, CInt(Sql("SELECT END_Mkbn FROM [演習進捗ﾃﾞｰﾀ] WHERE END_Uid = 'u001' AND END_Ecd = 1 AND END_Contentscd = 1")))
         Assert.Equal(0, CInt(Sql("SELECT END_Okbn FROM [演習進捗ﾃﾞｰﾀ] WHERE END_Uid = 'u001' AND END_Ecd = 1 AND END_Contentscd = 1")))
         Assert.True(CDec(Sql("SELECT SUD_Time FROM [すうﾄﾚ進捗ﾃﾞｰﾀ] WHERE SUD_Uid = 'u001' AND SUD_Kbn = ?", sutKbn)) > 0)
+        Assert.Equal(3, CInt(Sql("SELECT SUD_Okbn FROM [すうﾄﾚ進捗ﾃﾞｰﾀ] WHERE SUD_Uid = 'u001' AND SUD_Kbn = ?", sutKbn)))
         Assert.Equal("しんきろく！", Field(Of Control)(drill, recordLabel).Text)
         Assert.StartsWith(logData, CStr(Sql("SELECT LOG_Data FROM [Log明細ﾃﾞｰﾀ] WHERE LOG_Uid = 'u001' AND LOG_Ccd = 1 AND LOG_Sccd = ? AND LOG_Akbn = 1", sutKbn)))
         Field(Of Button)(drill, "GcButtonEnd").PerformClick()

@@ -329,6 +329,7 @@ Partial Public Class f演習九九トレ
                 If gMkbn = 30 Then
                     gMkbn = _tableRow + 20
                 End If
+                ベストチェック()
                 Set_進捗すうトレ()
                 gMkbn = wMkbn
             End If

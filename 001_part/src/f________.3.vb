@@ -481,6 +481,7 @@ Partial Public Class f演習九九ます計算
             GcLBTime.Text = GcLTime.Text
             GcLBTime.Tag = GcLTime.Tag
             gBTime = GcLTime.Tag
+            ベストチェック()
             Set_進捗すうトレ()
 
         End If

@@ -152,6 +152,7 @@ Partial Public Class f演習すうトレ十ます
 
                     gBTime = GcLTime.Tag
 
+                    ベストチェック()
                     Set_進捗すうトレ()
 
                 End If

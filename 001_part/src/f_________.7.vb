@@ -395,6 +395,7 @@ Partial Public Class f演習すうトレ百ます
                 GcLBTime.Text = GcLTime.Text
                 GcLBTime.Tag = GcLTime.Tag
                 gBTime = CDec(GcLTime.Tag)
+                Call ベストチェック()
                 Call Set_進捗すうトレ()
             End If
 

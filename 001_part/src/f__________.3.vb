@@ -433,6 +433,7 @@ Partial Public Class f演習すうトレともだち
             _stopwatch.Stop()
             Dim wOK As Boolean = True
             wPage = 1
+            解答表示()
             Timer1.Enabled = False
             InputColor(_inputCounter - 1, False)
             GcButtonAgainB.Visible = True
@@ -483,6 +484,7 @@ Partial Public Class f演習すうトレともだち
                 GcLBTime.Text = GcLTime.Text
                 GcLBTime.Tag = GcLTime.Tag
                 gBTime = GcLTime.Tag                'ベストタイムの取得
+                Call ベストチェック()
                 Call Set_進捗すうトレ()
             End If
 

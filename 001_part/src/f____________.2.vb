@@ -491,6 +491,7 @@ Public Class f演習すうトレたりないかず
                 GcLBTime.Tag = GcLTime.Tag
                 gBTime = GcLTime.Tag
                 NewRecordLabel.Text = "しんきろく！"
+                ベストチェック()
                 Set_進捗すうトレ()
             End If
 
