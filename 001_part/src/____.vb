@@ -532,7 +532,9 @@ Public Class fログイン
 
     Private Sub GcButtonEnd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GcButtonEnd.Click
 
-        Call PlaySound(My.Resources.sousa)
+        ' A player of its own: under Mono, PlaySync after Play on one player plays both at once on one device and can hang.
+        Call StopSound()
+        player = New System.Media.SoundPlayer(My.Resources.sousa)
         player.PlaySync()
         Application.Exit()
     End Sub
