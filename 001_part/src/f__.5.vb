@@ -252,15 +252,17 @@ Partial Public Class f演習
                                           New Size(wImgWidth, wImgHeight)), _
                             0, 0, img59(wYkbn - 10).Size.Width, img59(wYkbn - 10).Size.Height, GraphicsUnit.Pixel, myIA)
         End Select
-        ' PictureMon.Image must already be set. It is drawn at its own pixel size; only its offset
-        ' is scaled by ratio.
+        ' PictureMon.Image is set by 問題作成, which has not run yet when f演習_Load draws the first board.
+        ' It is drawn at its own pixel size; only its offset is scaled by ratio.
         Dim Himg As System.Drawing.Image
         Himg = PictureMon.Image
-        wImgWidth = Himg.Size.Width
-        wImgHeight = Himg.Size.Height
-        wX = CInt(10 * ratio)
-        wY = CInt(7 * ratio)
-        g.DrawImage(Himg, wX, wY, wImgWidth, wImgHeight)
+        If Himg IsNot Nothing Then
+            wImgWidth = Himg.Size.Width
+            wImgHeight = Himg.Size.Height
+            wX = CInt(10 * ratio)
+            wY = CInt(7 * ratio)
+            g.DrawImage(Himg, wX, wY, wImgWidth, wImgHeight)
+        End If
         ' The frame is drawn last so it overlays the beads, the hint and the problem list.
         wImgWidth = CInt(imgW.Size.Width * ratio)
         wImgHeight = CInt(imgW.Size.Height * ratio)
