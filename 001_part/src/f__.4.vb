@@ -154,14 +154,14 @@ Partial Public Class f演習
 
 
         ' Leading digits decide whether the quotient starts two columns or one left of the
-        ' dividend. For 7/2, 7 > 2 × 3, so 3 goes at 10^9 with 7 at 10^7. For 4/8, 4 < 8 × 5, so 5
-        ' goes at 10^8.
+        ' dividend. For 7/2, 7 > 2 × 3, so 3 goes at 10^9 with 7 at 10^7; for 84/4, 8 = 4 × 2 also leaves
+        ' room, so 2 goes at 10^10. For 4/8, 4 < 8 × 5, so 5 goes at 10^8.
         Su = Mid(wS2, 1, 1)
         String4 = Mid(wS11wk, 1, 1)
         String3 = Su * String4
 
         Su = Mid(wS1, 1, 1)
-        If Su > String3 Then
+        If Su >= String3 Then
             w割計算 = wHS1 + Len(wS1) + 1 - Len(wS11) + 2 - 1
             w割数式 = 1
 
