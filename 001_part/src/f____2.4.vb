@@ -379,7 +379,7 @@ Partial Public Class f演習問題2
             g = alData.Item(inCnt)
             ' Controls whose names are not listed here keep their current location.
             Select Case c.Name
-                Case "GcNum",
+                Case "InputNumber",
                      "GcLabelBatu",
                      "GcLabelMaru",
                      "GcButtonModel",
