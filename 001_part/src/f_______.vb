@@ -617,7 +617,10 @@ Public Class fフラッシュ暗算
         Dim wTama As Decimal
         wTama = 0
         System.Threading.Thread.Sleep(250)
-        PlaySound(My.Resources.countdown)
+        ' The countdown is played only synchronously: a second play of a player already playing
+        ' overlaps it under Mono.
+        StopSound()
+        player = New System.Media.SoundPlayer(My.Resources.countdown)
         ' PlaySync blocks until the countdown sound ends, so the first number does not appear
         ' during the countdown.
         player.PlaySync()
