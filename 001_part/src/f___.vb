@@ -322,6 +322,8 @@ Public Class f読上算
                 Gkbn = 3
                 表示処理()
             Case 3 ' 3-問成メイン処理
+                ' The form has closed if H was confirmed during the reading: nothing more to show.
+                If wEndFlg Then Exit Sub
                 GcLabelMsg.Text = gTitle & "　レベル" & StrConv(gMonLv, VbStrConv.Wide)
                 GcLabelMsg.Text = "５もんせいかいすると　レベル" & StrConv(gMonLv, VbStrConv.Wide) & "クリア"
                 OB_EV_Set(GcLabelMsg, True, True)
@@ -454,6 +456,8 @@ Public Class f読上算
                 表示処理()
 
             Case 6 'お手本処理（戻る）
+                ' The form has closed if H was confirmed during the reading: nothing more to show.
+                If wEndFlg Then Exit Sub
 
                 OB_EV_Set(GcButtonWav, False, True)
                 OB_EV_Set(GcNum, True, True)
@@ -641,7 +645,7 @@ Public Class f読上算
             ' DoEvents keeps the form painting and handling clicks while the voice speaks, so
             ' handlers such as GcShapeHome_Click can run in the middle of this method.
             Application.DoEvents()
-        Loop Until EndStreamFlg
+        Loop Until EndStreamFlg Or wEndFlg
         For i = 1 To gMonKuti
             ' GcShapeHome_Click sets this once leaving is confirmed, and no further numbers are
             ' read after that.
@@ -672,7 +676,7 @@ Public Class f読上算
             End If
             Do
                 Application.DoEvents()
-            Loop Until EndStreamFlg
+            Loop Until EndStreamFlg Or wEndFlg
 
         Next
 

@@ -323,6 +323,8 @@ Public Class fフラッシュ暗算
                 表示処理()
             Case 3
                 Cursor.Show()
+                ' The form has closed if H was confirmed during the flash: nothing more to show.
+                If wEndFlg Then Exit Sub
                 GcLabelMsg.Text = gTitle & "　レベル" & StrConv(gMonLv, vbWide)
                 GcLabelMsg.Text = "５もんせいかいすると　レベル" & StrConv(gMonLv, vbWide) & "クリア"
                 OB_EV_Set(GcLabelMsg, True, True)
@@ -451,6 +453,8 @@ Public Class fフラッシュ暗算
                 Gkbn = 6
                 表示処理()
             Case 6
+                ' The form has closed if H was confirmed during the flash: nothing more to show.
+                If wEndFlg Then Exit Sub
                 OB_EV_Set(GcNum, True, True)
                 GcNum.ReadOnly = True
                 OB_EV_Set(GcButtonModel, False, False)
