@@ -130,7 +130,8 @@ Public Class PracticeDrillTests
         Dim box = Field(Of Control)(drill, "AnswerInput")
         For i = 0 To 50
             Wait(20)
-            TypeAnswer(box, If(i = 0, 10, 10 - Field(Of Integer)(drill, "wAnswer")))
+            Dim right = 10 - Field(Of Integer)(drill, "wAnswer")
+            TypeAnswer(box, If(i = 0, right Mod 9 + 1, right)) ' the first answer wrong (the box takes 1 digit)
             If i < 50 Then Field(Of Button)(drill, "GcButtonneNextQ").PerformClick()
         Next
         AssertFinished(drill, 6, "2,1,1", "NewRecordLabel")
