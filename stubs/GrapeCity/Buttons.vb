@@ -9,6 +9,7 @@ Namespace GrapeCity.Win.Buttons
 
         Private _h As TextHAlign = TextHAlign.Left
         Private _v As TextVAlign = TextVAlign.Top
+        Private ReadOnly _format As New StringFormat()
 
         Public Property TextHAlign As TextHAlign
             Get
@@ -35,6 +36,20 @@ Namespace GrapeCity.Win.Buttons
             Dim col As Integer = If(_h = TextHAlign.Center, 1, If(_h = TextHAlign.Right, 2, 0))
             Dim row As Integer = If(_v = TextVAlign.Middle, 1, If(_v = TextVAlign.Bottom, 2, 0))
             TextAlign = CType(1 << (row * 4 + col), ContentAlignment)
+            _format.Alignment = CType(col, StringAlignment)
+            _format.LineAlignment = CType(row, StringAlignment)
+        End Sub
+
+        ' Draws its image and text itself: Mono's Label draws no text in a box shorter than a line of its font,
+        ' where the text shows clipped to the box.
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            If Image IsNot Nothing Then
+                e.Graphics.DrawImage(Image, (ClientSize.Width - Image.Width) \ 2, (ClientSize.Height - Image.Height) \ 2)
+            End If
+            Dim box As New Rectangle(Padding.Left, Padding.Top, ClientSize.Width - Padding.Horizontal, ClientSize.Height - Padding.Vertical)
+            Using brush As New SolidBrush(If(Enabled, ForeColor, SystemColors.GrayText))
+                e.Graphics.DrawString(Text, Font, brush, box, _format)
+            End Using
         End Sub
     End Class
 
@@ -47,6 +62,8 @@ Namespace GrapeCity.Win.Buttons
 
         Public Sub New()
             BackgroundImageLayout = ImageLayout.Stretch
+            ' The face under the state's image: where there is no art, the white text reads on it.
+            BackColor = Color.Gray
         End Sub
 
         Public Property NormalImage As Image
