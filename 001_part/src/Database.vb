@@ -101,9 +101,9 @@ Module Database
 
     Public Function Get_CNSTR(ByRef strFileName As String) As String
         ' The whole file is read with the system ANSI code page.
-        Dim sr As New StreamReader(strFileName, Encoding.Default)
-
-        Return sr.ReadToEnd()
+        Using sr As New StreamReader(strFileName, Encoding.Default)
+            Return sr.ReadToEnd()
+        End Using
     End Function
 
     Public Sub TB_Insert(ByRef scn As OleDbConnection, ByVal Tb As String, ByRef Arritem As Object(,), ByRef Tran As OleDbTransaction)
