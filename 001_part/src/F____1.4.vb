@@ -399,7 +399,7 @@ Partial Public Class f演習問題1
         If SORRen = 0 Then
             '演習ご破算表示
             Call 演習ご破算処理(PicSoroban)
-            wDR = SOROrs.Rows.Item(1)
+            If SOROrs.Rows.Count > 0 Then wDR = SOROrs.Rows.Item(0)
             ' A fixed pause of 500 follows the board clear. Later steps take ESM_Wait from their
             ' row.
             SORWait = 500
