@@ -24,7 +24,7 @@ Partial Public Class MakeTenSearchForm
             inCnt = inCnt + 1
             data1.inPoint = New Point(ctl.Location.X, ctl.Location.Y)
             data1.inSizet = New Size(ctl.Size.Width, ctl.Size.Height)
-            data1.inFont = New Font(ctl.Font.Name, ctl.Font.Size)
+            data1.inFont = New Font(ctl.Font.Name, ctl.Font.Size, ctl.Font.Style, ctl.Font.Unit)
             data1.inVisible = ctl.Visible
             ' Controls stay hidden until Set_Resize restores the saved visibility, so they are not
             ' drawn at design positions while the window grows.
@@ -75,7 +75,7 @@ Partial Public Class MakeTenSearchForm
             ' margin.
             ctl.Location = New Point(data1.inPoint.X * rate + stx, data1.inPoint.Y * rate + sty)
             ctl.Size = New Size(data1.inSizet.Width * rate, data1.inSizet.Height * rate)
-            ctl.Font = New Font(data1.inFont.Name, (data1.inFont.Size * rate), data1.inFont.Style, GraphicsUnit.Pixel)
+            ctl.Font = New Font(data1.inFont.Name, (data1.inFont.Size * rate), data1.inFont.Style, data1.inFont.Unit)
             ctl.Visible = data1.inVisible
         Next
     End Sub
