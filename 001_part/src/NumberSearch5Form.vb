@@ -27,7 +27,7 @@ Public Class NumberSearch5Form
             inCnt += 1
             beforeData.inPoint = New Point(ctrl.Location.X, ctrl.Location.Y)
             beforeData.inSizet = New Size(ctrl.Size.Width, ctrl.Size.Height)
-            beforeData.inFont = New Font(ctrl.Font.Name, ctrl.Font.Size)
+            beforeData.inFont = New Font(ctrl.Font.Name, ctrl.Font.Size, ctrl.Font.Style, ctrl.Font.Unit)
             beforeData.inVisible = ctrl.Visible
             ctrl.Visible = False
             alData.Add(beforeData)
@@ -77,7 +77,7 @@ Public Class NumberSearch5Form
             wk = alData(inCnt)
             ctrl.Location = New Point((wk.inPoint.X * resizeXY) + startX, (wk.inPoint.Y * resizeXY) + startY)
             ctrl.Size = New Size((wk.inSizet.Width * resizeXY), (wk.inSizet.Height * resizeXY))
-            ctrl.Font = New Font(wk.inFont.Name, (wk.inFont.Size * resizeXY), wk.inFont.Style, GraphicsUnit.Pixel)
+            ctrl.Font = New Font(wk.inFont.Name, (wk.inFont.Size * resizeXY), wk.inFont.Style, wk.inFont.Unit)
             ctrl.Visible = wk.inVisible
         Next
 
