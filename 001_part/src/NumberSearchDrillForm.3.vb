@@ -19,7 +19,7 @@ Partial Public Class NumberSearchDrillForm
             inCnt = inCnt + 1
             k.inPoint = New System.Drawing.Point(p.Location.X, p.Location.Y)
             k.inSizet = New System.Drawing.Size(p.Size.Width, p.Size.Height)
-            k.inFont = New System.Drawing.Font(p.Font.Name, p.Font.Size)
+            k.inFont = New System.Drawing.Font(p.Font.Name, p.Font.Size, p.Font.Style, p.Font.Unit)
             k.inVisible = p.Visible
             ' Controls stay hidden until Set_Resize restores each recorded Visible value, so the
             ' form shows nothing scaled at the wrong size.
@@ -77,7 +77,7 @@ Partial Public Class NumberSearchDrillForm
             ' resizes never pile up rounding error.
             p.Location = New System.Drawing.Point(CInt(k.inPoint.X * baseR + X0), CInt(k.inPoint.Y * baseR + Y0))
             p.Size = New System.Drawing.Size(CInt(k.inSizet.Width * baseR), CInt(k.inSizet.Height * baseR))
-            p.Font = New System.Drawing.Font(k.inFont.Name, k.inFont.Size * baseR, k.inFont.Style, System.Drawing.GraphicsUnit.Pixel)
+            p.Font = New System.Drawing.Font(k.inFont.Name, k.inFont.Size * baseR, k.inFont.Style, k.inFont.Unit)
             p.Visible = k.inVisible
         Next
     End Sub
