@@ -36,7 +36,7 @@ Public Class PracticeSearchForm
             inCnt = inCnt + 1
             wAry.inPoint = New Point(c.Location.X, c.Location.Y)         '　位置
             wAry.inSizet = New Size(c.Size.Width, c.Size.Height)         '　グラフィックオブジェクトのサイズ
-            wAry.inFont = New Font(c.Font.Name, c.Font.Size)             '　フォント情報
+            wAry.inFont = New Font(c.Font.Name, c.Font.Size, c.Font.Style, c.Font.Unit)             '　フォント情報
             wAry.inVisible = c.Visible
             ' All controls stay hidden until Set_Resize puts them back with their saved
             ' visibility, so none are seen at their designed positions.
@@ -92,7 +92,7 @@ Public Class PracticeSearchForm
             '//ここで画像とサイズを表示//
             wAllControl.Location = New Point(((htw.inPoint.X * wLP) + hw), (htw.inPoint.Y * wLP) + hw2)
             wAllControl.Size = New Size(htw.inSizet.Width * wLP, htw.inSizet.Height * wLP)
-            wAllControl.Font = New Font(htw.inFont.Name, CSng(htw.inFont.Size * wLP), htw.inFont.Style, GraphicsUnit.Pixel)
+            wAllControl.Font = New Font(htw.inFont.Name, CSng(htw.inFont.Size * wLP), htw.inFont.Style, htw.inFont.Unit)
             wAllControl.Visible = htw.inVisible
         Next
     End Sub
