@@ -88,7 +88,7 @@ Public Class fログイン
             inCnt = inCnt + 1
             keyId.inPoint = New Point(ctrl.Location.X, ctrl.Location.Y)
             keyId.inSizet = New Size(ctrl.Size.Width, ctrl.Size.Height)
-            keyId.inFont = New Font(ctrl.Font.Name, ctrl.Font.Size)
+            keyId.inFont = New Font(ctrl.Font.Name, ctrl.Font.Size, ctrl.Font.Style)
             keyId.inVisible = ctrl.Visible
             keyId.inTag = ctrl.Tag
             ctrl.Visible = False
@@ -371,6 +371,7 @@ Public Class fログイン
                                 NKLoginKbnYmd = Format(CDate(SQL_reader("KTO_LoginYmd")), "yyyy/MM/dd")
                             End If
                         End If
+                        SQL_reader.Close()
                         r1.Close()
 
                         If gKFlg = 1 Then
