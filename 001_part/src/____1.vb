@@ -348,7 +348,6 @@ Partial Public Class f演習問題1
 
     Private Sub GcButtonCalculator_Click(sender As Object, e As EventArgs) Handles GcButtonCalculator.Click
         Call PlaySound(My.Resources.sousa)
-        Call PlaySound(My.Resources.sousa)
 
         If gCalculatorFlg Then
             gCalculatorFlg = False
