@@ -525,6 +525,15 @@ Partial Public Class f演習
         wImgHeight = CInt(imgW.Size.Height * ratio)
         g.DrawImage(imgW, 0, 0, wImgWidth, wImgHeight)
         g.Dispose()
+        myFont1.Dispose()
+        myFont10.Dispose()
+        sloFont31.Dispose()
+        sloFont25.Dispose()
+        sloFont19.Dispose()
+        brs.Dispose()
+        brs0.Dispose()
+        sr.Dispose()
+        imgW.Dispose()
 
         Return pic1
     End Function
