@@ -138,9 +138,13 @@ Partial Public Class f演習
                     If Wkbn = 1 Then
                         ' Pen width scales with the image, so the border stays 4 base pixels
                         ' thick.
-                        gra.DrawRectangle(New Pen(Color.Blue, 4 * wAllWidth), wPx, wPy, wpicWidth, wpicHeight)
+                        Using wPen As New Pen(Color.Blue, 4 * wAllWidth)
+                            gra.DrawRectangle(wPen, wPx, wPy, wpicWidth, wpicHeight)
+                        End Using
                     Else
-                        gra.DrawRectangle(New Pen(Color.Red, 4 * wAllWidth), wPx, wPy, wpicWidth, wpicHeight)
+                        Using wPen As New Pen(Color.Red, 4 * wAllWidth)
+                            gra.DrawRectangle(wPen, wPx, wPy, wpicWidth, wpicHeight)
+                        End Using
                     End If
 
                 Case 2
@@ -154,9 +158,13 @@ Partial Public Class f演習
                     End If
                     wPy = (50) * wAllWidth
                     If Wkbn = 1 Then
-                        gra.DrawRectangle(New Pen(Color.Blue, 4 * wAllWidth), wPx, wPy, wpicWidth, wpicHeight)
+                        Using wPen As New Pen(Color.Blue, 4 * wAllWidth)
+                            gra.DrawRectangle(wPen, wPx, wPy, wpicWidth, wpicHeight)
+                        End Using
                     Else
-                        gra.DrawRectangle(New Pen(Color.Red, 4 * wAllWidth), wPx, wPy, wpicWidth, wpicHeight)
+                        Using wPen As New Pen(Color.Red, 4 * wAllWidth)
+                            gra.DrawRectangle(wPen, wPx, wPy, wpicWidth, wpicHeight)
+                        End Using
                     End If
 
                 Case 3
@@ -170,7 +178,9 @@ Partial Public Class f演習
                     wpicHeight = wImg.Size.Height * wAllWidth
                     wPx = (388 - x) * wAllWidth
                     wPy = 0
-                    gra.DrawRectangle(New Pen(Color.Gray, 4 * wAllWidth), wPx, wPy, wpicWidth, wpicHeight)
+                    Using wPen As New Pen(Color.Gray, 4 * wAllWidth)
+                        gra.DrawRectangle(wPen, wPx, wPy, wpicWidth, wpicHeight)
+                    End Using
 
             End Select
 
@@ -178,6 +188,10 @@ Partial Public Class f演習
 
         ' Releases the Graphics. The bitmap itself is returned to the caller.
         gra.Dispose()
+        brush.Dispose()
+        brush2.Dispose()
+        brush3.Dispose()
+        wImg.Dispose()
         Get_演習問題Himg = wImage
     End Function
 
