@@ -109,8 +109,10 @@ Partial Public Class f演習
                             If MoveFlg(1) = True Then
                                 '全体のテキスト数を設定する
                                 DadaCount(1) = Len(LabelMsg1.Tag) + Len(LabelMsg2.Tag) + Len(LabelMsg3.Tag) + Len(LabelMsg4.Tag) - 1
+                                AniNextFlg = False
+                            ElseIf MoveFlg(3) = False And MoveFlg(5) = False Then
+                                AniNextFlg = False
                             End If
-                            AniNextFlg = False
                         End If
 
                         FrameDelay = 10
