@@ -20,7 +20,7 @@ Partial Public Class f九九トレ
             With wkey
                 .inPoint = New Point(cc.Location.X, cc.Location.Y)
                 .inSizet = New Size(cc.Size.Width, cc.Size.Height)
-                .inFont = New Font(cc.Font.Name, cc.Font.Size)
+                .inFont = New Font(cc.Font.Name, cc.Font.Size, cc.Font.Style, cc.Font.Unit)
                 .inVisible = cc.Visible
                 ' Controls stay hidden until Set_Resize puts them in place and restores the
                 ' visibility saved above.
@@ -78,8 +78,8 @@ Partial Public Class f九九トレ
             ' centring offset, so the layout keeps its proportions.
             sc.Location = New Point(wkey.inPoint.X * w3 + w5, wkey.inPoint.Y * w3 + w6)
             sc.Size = New Size(wkey.inSizet.Width * w3, wkey.inSizet.Height * w3)
-            ' The stored size is scaled and then read as pixels, not points.
-            sc.Font = New Font(wkey.inFont.Name, wkey.inFont.Size * w3, wkey.inFont.Style, GraphicsUnit.Pixel)
+            ' The stored size is scaled and applied in the unit the designer font used.
+            sc.Font = New Font(wkey.inFont.Name, wkey.inFont.Size * w3, wkey.inFont.Style, wkey.inFont.Unit)
             sc.Visible = wkey.inVisible
         Next
     End Sub
