@@ -127,7 +127,7 @@ Partial Public Class f演習問題1
     End Sub
 
     Private Sub GcButtonneNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GcButtonneNext.Click
-        ' CurrentRow is advanced before the bounds check, so it stays advanced even when no next
+        ' CurrentRow is advanced before the bounds check and moved back when no next
         ' entry exists.
         CurrentRow += 1
 
@@ -135,6 +135,7 @@ Partial Public Class f演習問題1
         If arContentsData.Count > CurrentRow Then
             mCont = CType(arContentsData.Item(CurrentRow), ContentsData)
         Else
+            CurrentRow -= 1
             Exit Sub
         End If
         ' Kinds 4, 6 to 11, 21 and any unlisted value leave this screen open.
