@@ -198,6 +198,8 @@ Partial Public Class f演習問題1
         bgGrp.DrawImage(Ximg, 0, 0, wx, wy)
 
         bgGrp.Dispose()
+        mSB.Dispose() : mSSB.Dispose() : mSSSB.Dispose() : mS4SB.Dispose() : mS5SB.Dispose()
+        SB1.Dispose() : SB2.Dispose() : sf.Dispose() : Ximg.Dispose()
 
         Get_演習問題img = bgImg
 
