@@ -158,6 +158,7 @@ Partial Public Class f演習問題2
         ' this form stays.
         CurrentRow = CurrentRow + 1
         If arContentsData.Count <= CurrentRow Then
+            CurrentRow = CurrentRow - 1
             Exit Sub
         End If
         ContentsData = arContentsData.Item(CurrentRow)
