@@ -360,7 +360,7 @@ Partial Public Class f演習問題2
         Dim wRow As DataRow
         If SORRen = 0 Then
             演習ご破算処理(PicSoroban)
-            wRow = SOROrs.Rows(1)
+            If SOROrs.Rows.Count > 0 Then wRow = SOROrs.Rows(0)
             ' Half a second of blank abacus before the first row.
             SORWait = 500
         Else
