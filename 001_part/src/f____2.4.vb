@@ -218,7 +218,6 @@ Partial Public Class f演習問題2
     Private Sub GcButtonCalculator_Click(sender As Object, e As EventArgs) Handles GcButtonCalculator.Click
 #Enable Warning BC42105 ' このスコープで値が値を返さない関数のパスがあります
         PlaySound(My.Resources.sousa)
-        PlaySound(My.Resources.sousa)
         If mデジそろ.gCalculatorFlg = True Then
             mデジそろ.gCalculatorFlg = False
         Else
