@@ -170,6 +170,15 @@ Partial Public Class f演習問題2
         ' transparent. Drawing it first would let the text sit on top.
         g.DrawImage(img, 0, 0, width, height)                               'ベースイメージをGraphicオブジェクトへ描画
         g.Dispose()                                                            'Graphicオブジェクトの解放
+        fontR.Dispose()
+        font_3.Dispose()
+        font_4.Dispose()
+        font_5.Dispose()
+        font_6.Dispose()
+        brush_kiso.Dispose()
+        brushH.Dispose()
+        img.Dispose()
+        strFormat.Dispose()
 
         Return bmp
     End Function
@@ -264,6 +273,9 @@ Partial Public Class f演習問題2
         g.DrawImage(wkMimg, 0, 0, width, height)                                 'イメージを反映したイメージをGraphicオブジェクトへ描画
         '-------------------------------------------------------------------------------
         g.Dispose()                                                            'Graphicオブジェクトの解放
+        brush_kiso.Dispose()
+        brushH.Dispose()
+        img.Dispose()
 
         Return bmp
     End Function
