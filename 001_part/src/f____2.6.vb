@@ -285,6 +285,13 @@ Partial Public Class f演習問題2
         End Select
 
         Snap.Dispose()
+        Soroban.Dispose()
+        For Each arr As Image() In {YOKOB, Jewel, KAI, TOJI, YOKO}
+            For Each img As Image In arr
+                If img IsNot Nothing Then img.Dispose()
+            Next
+        Next
+        IA.Dispose()
 
         ' The caller owns the returned bitmap. Its Graphics is already disposed.
         Return M
