@@ -52,7 +52,7 @@ Public Class fそろばんLv
             inCnt += 1
             wkEdit.inPoint = New Drawing.Point(ctl.Location.X, ctl.Location.Y)
             wkEdit.inSizet = New Drawing.Size(ctl.Size.Width, ctl.Size.Height)
-            wkEdit.inFont = New Font(ctl.Font.Name, ctl.Font.Size)
+            wkEdit.inFont = New Font(ctl.Font.Name, ctl.Font.Size, ctl.Font.Style)
             wkEdit.inVisible = ctl.Visible
             ' Controls stay hidden until Set_Resize restores their recorded visibility, so the
             ' unscaled layout is never shown.
