@@ -31,7 +31,7 @@ Partial Public Class f演習九九ます計算
             inCnt = inCnt + 1
             ky.inPoint = New Point(con.Location.X, con.Location.Y)
             ky.inSizet = New Size(con.Size.Width, con.Size.Height)
-            ky.inFont = New Font(con.Font.Name, con.Font.Size)
+            ky.inFont = New Font(con.Font.Name, con.Font.Size, con.Font.Style, con.Font.Unit)
             ky.inVisible = con.Visible
             ' Each control stays hidden until Set_Resize places it and restores its visibility.
             con.Visible = False
@@ -85,7 +85,7 @@ Partial Public Class f演習九九ます計算
             ky = DirectCast(alData(inCnt), KeyState)
             con.Location = New Point(ky.inPoint.X * r + nx, ky.inPoint.Y * r + ny)
             con.Size = New Size(ky.inSizet.Width * r, ky.inSizet.Height * r)
-            con.Font = New Font(ky.inFont.Name, ky.inFont.Size * r, ky.inFont.Style, System.Drawing.GraphicsUnit.Pixel)
+            con.Font = New Font(ky.inFont.Name, ky.inFont.Size * r, ky.inFont.Style, ky.inFont.Unit)
             ' Restores the visibility that iniResize recorded before it hid the control.
             con.Visible = ky.inVisible
         Next
