@@ -251,6 +251,7 @@ Partial Public Class f演習九九トレ
 
         GcButtonCalculator.Visible = False
         GcButtonDecide.Visible = False
+        NumberInput.Enabled = False
 
         ' The keypad is hidden and disabled until the next problem finishes being spoken.
         gCalculatorFlg = False
