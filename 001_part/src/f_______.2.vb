@@ -42,7 +42,7 @@ Public Class f演習コンテンツ
 
             data.inPoint = New Point(c.Location.X, c.Location.Y)
             data.inSizet = New Size(c.Size.Width, c.Size.Height)
-            data.inFont = New Font(c.Font.Name, c.Font.Size)
+            data.inFont = New Font(c.Font.Name, c.Font.Size, c.Font.Style)
             ' Visibility is recorded before the control is hidden; reversing these lines would
             ' store False for all.
             data.inVisible = c.Visible
