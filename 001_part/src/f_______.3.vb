@@ -21,7 +21,7 @@ Public Class fすうトレ十ます
             inCnt += 1
             p.inPoint = New Point(c.Location.X, c.Location.Y)
             p.inSizet = New Size(c.Size.Width, c.Size.Height)
-            p.inFont = New Font(c.Font.Name, c.Font.Size)
+            p.inFont = New Font(c.Font.Name, c.Font.Size, c.Font.Style, c.Font.Unit)
             p.inVisible = c.Visible
             c.Visible = False
             alData.Add(p)
@@ -67,7 +67,7 @@ Public Class fすうトレ十ます
             p = alData(inCnt)
             a.Location = New Point(CInt(p.inPoint.X * c + ch), CInt(p.inPoint.Y * c + cw))
             a.Size = New Size(CInt(p.inSizet.Width * c), CInt(p.inSizet.Height * c))
-            a.Font = New System.Drawing.Font(p.inFont.Name, CSng(p.inFont.Size * c), p.inFont.Style, System.Drawing.GraphicsUnit.Pixel)
+            a.Font = New System.Drawing.Font(p.inFont.Name, CSng(p.inFont.Size * c), p.inFont.Style, p.inFont.Unit)
             a.Visible = p.inVisible
         Next
     End Sub
