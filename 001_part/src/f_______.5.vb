@@ -24,7 +24,7 @@ Partial Public Class fすうトレ百ます
             Me.inCnt = Me.inCnt + 1
             c.inPoint = New Point(ctl.Location.X, ctl.Location.Y)
             c.inSizet = New Size(ctl.Size.Width, ctl.Size.Height)
-            c.inFont = New Drawing.Font(ctl.Font.Name, ctl.Font.Size)
+            c.inFont = New Drawing.Font(ctl.Font.Name, ctl.Font.Size, ctl.Font.Style, ctl.Font.Unit)
             c.inVisible = ctl.Visible
             ' Every control is hidden here; Set_Resize later restores each one's saved visibility.
             ctl.Visible = False
@@ -77,7 +77,7 @@ Partial Public Class fすうトレ百ます
             'コントロール位置取得
             ctl.Location = New Point((c.inPoint.X * par) + HV, (c.inPoint.Y * par) + WV)
             ctl.Size = New Size(c.inSizet.Width * par, c.inSizet.Height * par)         'コントロールサイズ取得
-            ctl.Font = New Drawing.Font(c.inFont.Name, (c.inFont.Size * par), c.inFont.Style, GraphicsUnit.Pixel)
+            ctl.Font = New Drawing.Font(c.inFont.Name, (c.inFont.Size * par), c.inFont.Style, c.inFont.Unit)
             ctl.Visible = c.inVisible
         Next
     End Sub
