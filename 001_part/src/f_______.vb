@@ -46,7 +46,7 @@ Public Class fフラッシュ暗算
             Dim a_data As ControlLayout
             a_data.inPoint = New System.Drawing.Point(c.Location.X, c.Location.Y)
             a_data.inSizet = New System.Drawing.Size(c.Size.Width, c.Size.Height)
-            a_data.inFont = New System.Drawing.Font(c.Font.Name, c.Font.Size)
+            a_data.inFont = New System.Drawing.Font(c.Font.Name, c.Font.Size, c.Font.Style)
             a_data.inVisible = c.Visible
             ' Every control stays hidden until Set_Resize restores the visibility recorded here.
             c.Visible = False
