@@ -17,7 +17,7 @@ Partial Class fすうトレともだち
             inCnt = inCnt + 1
             c.inPoint = New Point(con.Location.X, con.Location.Y)
             c.inSizet = New Size(con.Size.Width, con.Size.Height)
-            c.inFont = New Font(con.Font.Name, con.Font.Size)
+            c.inFont = New Font(con.Font.Name, con.Font.Size, con.Font.Style, con.Font.Unit)
             c.inVisible = con.Visible
 
             ' Hidden until Set_Resize scales it, so the unscaled layout is not shown.
@@ -75,7 +75,7 @@ Partial Class fすうトレともだち
             c = alData.Item(inCnt)
             Cont.Location = New Point(c.inPoint.X * restSize + xLoca, c.inPoint.Y * restSize + yLoca)
             Cont.Size = New Size(c.inSizet.Width * restSize, c.inSizet.Height * restSize)
-            Cont.Font = New Font(c.inFont.Name(), c.inFont.Size() * restSize, c.inFont.Style(), GraphicsUnit.Pixel)
+            Cont.Font = New Font(c.inFont.Name(), c.inFont.Size() * restSize, c.inFont.Style(), c.inFont.Unit())
             ' Puts back the visibility that iniResize saved before hiding each control.
             Cont.Visible = c.inVisible
         Next
