@@ -185,6 +185,7 @@ Partial Public Class fすうトレともだち
     Private Sub GcButtonDecide_Click(sender As Object, e As EventArgs) Handles GcButtonDecide.Click
         ' Focus returns to the input box so typing can continue after the click.
         NumberInput.Select()
+        Call InputData(Mcnt)
         Call チェック処理(Mcnt)
     End Sub
 
