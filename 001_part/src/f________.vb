@@ -42,8 +42,8 @@ Public Class fそろばんメニュー
             '   コントロールの位置と大きさをインスタンスに格納
             wData.inPoint = New Point(con.Location.X, con.Location.Y)
             wData.inSizet = New Size(con.Size.Width, con.Size.Height)
-            ' Only the font name and numeric size are kept here.
-            wData.inFont = New Font(con.Font.Name, con.Font.Size)
+            ' The font name, numeric size and style are kept here.
+            wData.inFont = New Font(con.Font.Name, con.Font.Size, con.Font.Style)
             wData.inVisible = con.Visible
             ' Controls stay hidden until Set_Resize places them, so they never show at design size
             ' on the maximized form.
@@ -425,6 +425,13 @@ Public Class fそろばんメニュー
             End If
 
         Next W1
+        g.Dispose()
+        fnt.Dispose()
+        wZi1.Dispose()
+        wZi2.Dispose()
+        wZi3.Dispose()
+        wZi4.Dispose()
+        wZi9.Dispose()
 
         ' A Kbn outside 1 to 4 draws the bitmap but shows it nowhere.
         Select Case Kbn
