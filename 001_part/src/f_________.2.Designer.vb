@@ -246,7 +246,7 @@ Partial Class f九九トレコンテンツ
         Me.Level3Button.TabStop = False
         Me.Level3Button.Tag = "23"
         Me.Level3Button.Text = "３のだん"
-        Me.Level3Button.TextImageRelation = System.Windows.Forms.TextImageRelation.TextAboveImage
+        Me.Level3Button.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         Me.Level3Button.UseVisualStyleBackColor = True
         '
         'Level2Button
