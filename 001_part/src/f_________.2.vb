@@ -33,7 +33,7 @@ Public Class f九九トレコンテンツ
             inCnt += 1
             inKey.inPoint = New Point(ctrl.Location.X, ctrl.Location.Y)
             inKey.inSizet = New Size(ctrl.Size.Width, ctrl.Size.Height)
-            inKey.inFont = New Font(ctrl.Font.Name, ctrl.Font.Size)
+            inKey.inFont = New Font(ctrl.Font.Name, ctrl.Font.Size, ctrl.Font.Style)
             inKey.inVisible = ctrl.Visible
             ' Controls stay hidden until Set_Resize restores their saved visibility.
             ctrl.Visible = False
