@@ -27,7 +27,7 @@ Partial Public Class f演習すうトレ十ます
             inCnt += 1  ' 連番の加算
             dat.inPoint = New System.Drawing.Point(ctrl.Location.X, ctrl.Location.Y)
             dat.inSizet = New System.Drawing.Size(ctrl.Size.Width, ctrl.Size.Height)
-            dat.inFont = New System.Drawing.Font(ctrl.Font.Name, ctrl.Font.Size)
+            dat.inFont = New System.Drawing.Font(ctrl.Font.Name, ctrl.Font.Size, ctrl.Font.Style, ctrl.Font.Unit)
             dat.inVisible = ctrl.Visible
             ' Controls stay hidden until Set_Resize has placed them, then get their stored
             ' visibility back.
@@ -81,8 +81,8 @@ Partial Public Class f演習すうトレ十ます
             dat = alData(inCnt)
             ctrl.Location = New System.Drawing.Point(dat.inPoint.X * d + dL, dat.inPoint.Y * d + dT)
             ctrl.Size = New System.Drawing.Size(dat.inSizet.Width * d, dat.inSizet.Height * d)
-            ' The scaled size is applied in pixels, whatever unit the captured font used.
-            ctrl.Font = New System.Drawing.Font(dat.inFont.Name, dat.inFont.Size * d, dat.inFont.Style, GraphicsUnit.Pixel)
+            ' The scaled size is applied in the unit the captured font used.
+            ctrl.Font = New System.Drawing.Font(dat.inFont.Name, dat.inFont.Size * d, dat.inFont.Style, dat.inFont.Unit)
             ctrl.Visible = dat.inVisible
         Next
 
