@@ -17,7 +17,7 @@ Partial Public Class f演習すうトレ百ます
             inCnt += 1
             st.inPoint = New Point(obj.Location.X, obj.Location.Y)
             st.inSizet = New Size(obj.Size.Width, obj.Size.Height)
-            st.inFont = New Font(obj.Font.Name, obj.Font.Size)
+            st.inFont = New Font(obj.Font.Name, obj.Font.Size, obj.Font.Style, obj.Font.Unit)
             st.inVisible = obj.Visible
             ' Controls stay hidden until Set_Resize restores the saved visibility, so they are not
             ' seen at their unscaled positions.
@@ -76,9 +76,9 @@ Partial Public Class f演習すうトレ百ます
 
             obj.Location = New Point(st.inPoint.X * ratio + AsX, st.inPoint.Y * ratio + AsY)
             obj.Size = New Size(st.inSizet.Width * ratio, st.inSizet.Height * ratio)
-            ' The font is given in pixels so its size scales with the same ratio as the control
+            ' The font keeps its saved unit so its size scales with the same ratio as the control
             ' bounds.
-            obj.Font = New Font(st.inFont.Name, st.inFont.Size * ratio, st.inFont.Style, GraphicsUnit.Pixel)
+            obj.Font = New Font(st.inFont.Name, st.inFont.Size * ratio, st.inFont.Style, st.inFont.Unit)
             obj.Visible = st.inVisible
         Next
     End Sub
