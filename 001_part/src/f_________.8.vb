@@ -39,7 +39,7 @@ Public Class fすうトレコンテンツ
             inCnt += 1
             data.inPoint = New Point(ct.Location.X, ct.Location.Y)
             data.inSizet = New Size(ct.Size.Width, ct.Size.Height)
-            data.inFont = New Font(ct.Font.Name, ct.Font.Size)
+            data.inFont = New Font(ct.Font.Name, ct.Font.Size, ct.Font.Style)
             data.inVisible = ct.Visible
             ' Every control stays hidden until Set_Resize puts back its saved Visible flag.
             ct.Visible = False
