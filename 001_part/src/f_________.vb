@@ -290,6 +290,16 @@ Public Class fそろばんデータ作成
         g.DrawImage(pic, 0, 0, w, h)
 
         g.Dispose()
+        fnt.Dispose()
+        fntMon.Dispose()
+        fnts.Dispose()
+        fnts1.Dispose()
+        fnts2.Dispose()
+        bkblack.Dispose()
+        bkYellow.Dispose()
+        sf.Dispose()
+        imgAttrs.Dispose()
+        pic.Dispose()
 
         Return imgg
 
@@ -392,6 +402,10 @@ Public Class fそろばんデータ作成
         g.DrawImage(wkMimg, 0, 0, w, h)
 
         g.Dispose()
+        bkblack.Dispose()
+        bkYellow.Dispose()
+        imgAttrs.Dispose()
+        pic.Dispose()
 
         Return imgg
 
@@ -1082,6 +1096,9 @@ Public Class fそろばんデータ作成
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            If drs IsNot Nothing Then drs.Close()
+            cmd.Dispose()
         End Try
 
         Mno = CInt(GetRandom(-1, 0, alMondaiiti.Count))
@@ -1456,7 +1473,7 @@ Public Class fそろばんデータ作成
         If SORRen = 0 Then
             Call 演習ご破算処理(PicSoroban)       '画像を消すための見掛け上の動作
             Dim r As DataRow
-            r = SOROrs.Rows(1)
+            If SOROrs.Rows.Count > 1 Then r = SOROrs.Rows(1)
             SORWait = 500
         Else
             Dim r As DataRow
