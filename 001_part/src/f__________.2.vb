@@ -22,7 +22,7 @@ Partial Class f演習すうトレともだち
             inCnt += 1
             w.inPoint = New Point(al.Location.X, al.Location.Y)
             w.inSizet = New Size(al.Size.Width, al.Size.Height)
-            w.inFont = New Font(al.Font.Name, al.Font.Size)
+            w.inFont = New Font(al.Font.Name, al.Font.Size, al.Font.Style, al.Font.Unit)
             w.inVisible = al.Visible
             ' Each control is hidden until Set_Resize places it, so it never flashes at its design
             ' position. The design visibility is saved in inVisible and put back there.
@@ -71,7 +71,7 @@ Partial Class f演習すうトレともだち
                 w = CType(alData.Item(inCnt), ControlState)
                 al.Location = New Point(CInt(w.inPoint.X * Y_rato + WR_rato), CInt(w.inPoint.Y * Y_rato))
                 al.Size = New Size(CInt(w.inSizet.Width * Y_rato), CInt(w.inSizet.Height * Y_rato))
-                al.Font = New Font(w.inFont.Name, CSng(w.inFont.Size * Y_rato), w.inFont.Style, GraphicsUnit.Pixel)
+                al.Font = New Font(w.inFont.Name, CSng(w.inFont.Size * Y_rato), w.inFont.Style, w.inFont.Unit)
                 al.Visible = w.inVisible
             Next
         Else
@@ -83,7 +83,7 @@ Partial Class f演習すうトレともだち
                 w = CType(alData.Item(inCnt), ControlState)
                 al.Location = New Point(CInt(w.inPoint.X * X_rato), CInt(w.inPoint.Y * X_rato + HR_rato))
                 al.Size = New Size(CInt(w.inSizet.Width * X_rato), CInt(w.inSizet.Height * X_rato))
-                al.Font = New Font(w.inFont.Name, CSng(w.inFont.Size * X_rato), w.inFont.Style, GraphicsUnit.Pixel)
+                al.Font = New Font(w.inFont.Name, CSng(w.inFont.Size * X_rato), w.inFont.Style, w.inFont.Unit)
                 al.Visible = w.inVisible
             Next
         End If
