@@ -40,7 +40,7 @@ Public Class f演習すうトレたりないかず
             a.inSizet = New Size(c.Size.Width, c.Size.Height)
 
             'フォント名，サイズの設定
-            a.inFont = New Font(c.Font.Name, c.Font.Size)
+            a.inFont = New Font(c.Font.Name, c.Font.Size, c.Font.Style, c.Font.Unit)
             '開始時の表示・非表示の設定
             a.inVisible = c.Visible
             '初期設定は非表示
@@ -100,8 +100,8 @@ Public Class f演習すうトレたりないかず
             '位置と大きさを比率倍する
             c.Location = New Point(a.inPoint.X * w_Dev + wHosei, a.inPoint.Y * w_Dev + hHosei)
             c.Size = New Size(a.inSizet.Width * w_Dev, a.inSizet.Height * h_Dev)
-            ' Font size is scaled by the same factor as position and is applied in pixels.
-            c.Font = New Font(a.inFont.Name, (a.inFont.Size * w_Dev), a.inFont.Style, GraphicsUnit.Pixel)
+            ' Font size is scaled by the same factor as position, in the unit the designer font used.
+            c.Font = New Font(a.inFont.Name, (a.inFont.Size * w_Dev), a.inFont.Style, a.inFont.Unit)
             c.Visible = a.inVisible
         Next c
     End Sub
