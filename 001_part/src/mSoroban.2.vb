@@ -1,5 +1,6 @@
 Module mSoroban
     Public CurrentRow As Integer         '現在開始行
+    Private m進捗読込失敗 As Boolean      '進捗読込でエラーならTrue
 
     Public Sub Getコンテンツ()
 
@@ -936,6 +937,7 @@ Module mSoroban
 
         ' Get進捗 opens and closes its own connection, so it must run before Connect_Data below.
         Get進捗()
+        If m進捗読込失敗 Then Exit Sub
 
         ' Writes only when no stored value was read (gOkbn(0) stays 0) or the stored value is
         ' larger than gOkbn(1); a stored 0 counts as no row. gGakuKbn must be 1, 2 or 3 to pick a
@@ -1040,6 +1042,7 @@ Module mSoroban
         ' Reset first so a missing row, or a read that fails into the Catch, leaves 0; with
         ' several rows the last one read wins.
         gOkbn(0) = 0
+        m進捗読込失敗 = False
 
         Select Case gGakuKbn
             Case 1
@@ -1081,6 +1084,7 @@ Module mSoroban
             End While
 
         Catch ex As Exception
+            m進捗読込失敗 = True
             System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
 
