@@ -29,6 +29,7 @@ Partial Public Class f演習
                 ' ENS_Kbn 3 and 4 are drawn by Get_Soroban演習S instead. The check only runs while
                 ' CurrentRow is inside arContentsData.
                 If .ENS_Kbn = 3 Or .ENS_Kbn = 4 Then
+                    DisposeImages(imgW, img大, img大G, img大T, img大C) : imageAtt.Dispose() : bmpIMG.Dispose()
                     Return Get_Soroban演習S(OBpic, wsu, wkGcd, wYkbn, wYi, wYsu)
                 End If
             End With
@@ -240,8 +241,11 @@ Partial Public Class f演習
         iwkM = CInt(imgW.Size.Width * dblH) : iwkN = CInt(imgW.Size.Height * dblH)
         ' The frame is drawn last, so it lies over beads and hints wherever it is opaque.
         g.DrawImage(imgW, 0, 0, iwkM, iwkN)
-        ' Only the Graphics is released here; the caller owns the returned bitmap.
+        ' The Graphics and loaded images are released here; the caller owns the returned bitmap.
         g.Dispose()
+        DisposeImages(imgW, img大, img大G, img大T, img大C, img珠L(1))
+        DisposeImages(img人) : DisposeImages(img丸開く) : DisposeImages(img丸閉じる) : DisposeImages(img珠)
+        imageAtt.Dispose()
 
         Return bmpIMG
     End Function
@@ -368,6 +372,12 @@ Partial Public Class f演習
             OBpic.Image = bmpIMG : Me.Refresh()
         Next p
 
+    End Sub
+
+    Private Shared Sub DisposeImages(ByVal ParamArray imgs As Image())
+        For Each im As Image In imgs
+            If im IsNot Nothing Then im.Dispose()
+        Next
     End Sub
 
 End Class
