@@ -228,10 +228,9 @@ Module mデジそろ
             ' Min～Max の整数乱数を生成する。
             num2 = Int(Rnd() * (wMax - wMin + 1)) + wMin
 
-            ' The loop only exits on a value different from wkbefore. It needs at least two
-            ' integers in the range, or a wkbefore outside it; with wMin = wMax = wkbefore it
-            ' never ends.
-            If wkbefore <> num2 Then
+            ' The loop exits on a value different from wkbefore, or at once when wMin = wMax,
+            ' since the range then holds only one value.
+            If wkbefore <> num2 OrElse wMin = wMax Then
 
                 wkbefore = num2
                 GetRandom = num2
