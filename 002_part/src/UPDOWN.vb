@@ -25,12 +25,12 @@ Module UpDown
             Dim myRequest As HttpWebRequest =
                 CType(WebRequest.Create(url), HttpWebRequest)
             '応答の取得
-            Dim myResponse As HttpWebResponse =
+            Using myResponse As HttpWebResponse =
                 CType(myRequest.GetResponse(), HttpWebResponse)
             'レスポンスデータを取得するためのStreamを取得
-            Dim rs As Stream = myResponse.GetResponseStream()
+            Using rs As Stream = myResponse.GetResponseStream()
             'ファイルに書き込むためのFileStreamを開く
-            Dim fs As New FileStream(
+            Using fs As New FileStream(
                 fileName,
                 FileMode.Create,
                 FileAccess.Write)
@@ -50,6 +50,9 @@ Module UpDown
             '閉じる
             fs.Close()
             rs.Close()
+            End Using
+            End Using
+            End Using
         Catch ex As Exception
             '例外が発生した時の処理
         End Try
