@@ -103,6 +103,14 @@ Public Class f更新処理
     Private AppURL As String
     Private Sub fメニュー_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
+        Dim cnt As Integer = 0
+        For Each s As String In My.Application.CommandLineArgs
+            If cnt = 0 Then
+                Kbn = s
+            End If
+            cnt += 1
+        Next
+
         iniResize()
         Select Case Kbn
             Case 1
@@ -114,14 +122,6 @@ Public Class f更新処理
                 Me.WindowState = FormWindowState.Maximized
         End Select
         Set_Resize()
-
-        Dim cnt As Integer = 0
-        For Each s As String In My.Application.CommandLineArgs
-            If cnt = 0 Then
-                Kbn = s
-            End If
-            cnt += 1
-        Next
         Select Case Kbn
             Case 1
                 'デジそろ
@@ -193,6 +193,10 @@ Public Class f更新処理
                 ダウンロード主処理処理(AppURL, FNexe)
             End If
         Next
+        If fl AndAlso File.Exists(FNexe) Then
+            fvi = System.Diagnostics.FileVersionInfo.GetVersionInfo(FNexe)
+            fl = (fvi.FileMajorPart & "." & fvi.FileMinorPart & "." & fvi.FileBuildPart & "." & fvi.FilePrivatePart) <> Fversion
+        End If
         SetLoading(0)
         If fl Then
             MsgBox("サーバーとの接続ができませんでした。しばらくしてから実行して下さい。")
