@@ -63,9 +63,8 @@ Partial Public Class f演習
             inCnt = inCnt + 1
             tmp1.inPoint = New System.Drawing.Point(c.Location.X, c.Location.Y)
             tmp1.inSizet = New System.Drawing.Size(c.Size.Width, c.Size.Height)
-            ' Only the font's name and size are recorded. The Font(String, Single) constructor
-            ' gives regular style, so bold or italic is not restored from this record.
-            tmp1.inFont = New Font(c.Font.Name, c.Font.Size)
+            ' The font's name, size and style are recorded.
+            tmp1.inFont = New Font(c.Font.Name, c.Font.Size, c.Font.Style)
             tmp1.inVisible = c.Visible
             tmp1.inTag = c.Tag
             alData.Add(tmp1)

@@ -56,9 +56,9 @@ Public Class f読上算
             k.inPoint.Y = o.Location.Y
             k.inSizet.Width = o.Size.Width
             k.inSizet.Height = o.Size.Height
-            ' Only the font name and numeric size are kept. Set_Resize reapplies that number as
+            ' The font name, numeric size and style are kept. Set_Resize reapplies that number as
             ' pixels times wRitu.
-            k.inFont = New Font(o.Font.Name, o.Font.Size)
+            k.inFont = New Font(o.Font.Name, o.Font.Size, o.Font.Style)
             k.inVisible = o.Visible
             ' Every control is hidden while its design visibility is stored. Set_Resize restores
             ' the stored value.

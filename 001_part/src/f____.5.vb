@@ -29,8 +29,8 @@ Partial Public Class f演習問題2
             inCnt = inCnt + 1
             key.inPoint = New Point(c.Location.X, c.Location.Y)
             key.inSizet = New Size(c.Size.Width, c.Size.Height)
-            ' Only the font name and size are recorded; style such as bold is not kept.
-            key.inFont = New Font(c.Font.Name, c.Font.Size)
+            ' The font name, size, style and unit are recorded.
+            key.inFont = New Font(c.Font.Name, c.Font.Size, c.Font.Style, c.Font.Unit)
             ' Record visibility before hiding, because after the next line every control reads as
             ' not visible.
             key.inVisible = c.Visible

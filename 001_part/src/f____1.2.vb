@@ -27,9 +27,8 @@ Partial Class f演習問題1
 
             ini.inPoint = New Point(ct.Location.X, ct.Location.Y)  '座標取得
             ini.inSizet = New Size(ct.Size.Width, ct.Size.Height)  'サイズ取得
-            ' Only the font name and size are copied, so bold, italic and other styles are not
-            ' kept.
-            ini.inFont = New Font(ct.Font.Name, ct.Font.Size)      'フォント取得
+            ' The font name, size and style are copied.
+            ini.inFont = New Font(ct.Font.Name, ct.Font.Size, ct.Font.Style)      'フォント取得
             ' Read before the control is hidden below; swapping the two lines would record False
             ' for every control.
             ini.inVisible = ct.Visible                             'visible取得

@@ -47,8 +47,8 @@ Partial Public Class f演習問題2
             Key = alData(inCnt)
             ctl.Location = New Point(Key.inPoint.X * wRitu + wBaseX, Key.inPoint.Y * wRitu + wBaseY)
             ctl.Size = New Size(Key.inSizet.Width * wRitu, Key.inSizet.Height * wRitu)
-            ' The font is sized in pixels so that it grows by the same factor as the control.
-            ctl.Font = New Font(Key.inFont.Name, Key.inFont.Size * wRitu, Key.inFont.Style, GraphicsUnit.Pixel)
+            ' The font keeps its unit and grows by the same factor as the control.
+            ctl.Font = New Font(Key.inFont.Name, Key.inFont.Size * wRitu, Key.inFont.Style, Key.inFont.Unit)
             ctl.Visible = Key.inVisible
         Next
 

@@ -19,7 +19,7 @@ Partial Public Class f演習九九トレ
             inCnt = inCnt + 1
             data.inPoint = New Point(ctrl.Location.X, ctrl.Location.Y)
             data.inSizet = New Size(ctrl.Size.Width, ctrl.Size.Height)
-            data.inFont = New Font(ctrl.Font.Name, ctrl.Font.Size)
+            data.inFont = New Font(ctrl.Font.Name, ctrl.Font.Size, ctrl.Font.Style, ctrl.Font.Unit)
             data.inVisible = ctrl.Visible
 
             ' Each control stays hidden until Set_Resize moves it, which then restores the
@@ -79,7 +79,7 @@ Partial Public Class f演習九九トレ
             '新しい座標値を計算
             ctrl.Location = New Point(data.inPoint.X * ret + ofst1, data.inPoint.Y * ret + ofst2)
             ctrl.Size = New Size(data.inSizet.Width * ret, data.inSizet.Height * ret)
-            ctrl.Font = New Font(data.inFont.Name, data.inFont.Size * ret, data.inFont.Style, GraphicsUnit.Pixel)
+            ctrl.Font = New Font(data.inFont.Name, data.inFont.Size * ret, data.inFont.Style, data.inFont.Unit)
             ctrl.Visible = data.inVisible
         Next
     End Sub

@@ -50,7 +50,7 @@ Public Class fすうトレたりないかず
             inCnt += 1
             key.inPoint = New Point(c__.Location.X, c__.Location.Y)
             key.inSizet = New Size(c__.Size.Width, c__.Size.Height)
-            key.inFont = New Font(c__.Font.Name, c__.Font.Size)
+            key.inFont = New Font(c__.Font.Name, c__.Font.Size, c__.Font.Style, c__.Font.Unit)
             ' The control's own visibility is saved and then the control is hidden. Set_Resize
             ' restores the saved value, so nothing shows before the first layout pass.
             key.inVisible = c__.Visible
@@ -114,7 +114,7 @@ Public Class fすうトレたりないかず
 
             c__.Location = New Point(CInt(key.inPoint.X * wBairitu + wMarginX), CInt(key.inPoint.Y * wBairitu + wMarginy))
             c__.Size = New Size(CInt(key.inSizet.Width * wBairitu), CInt(key.inSizet.Height * wBairitu))
-            c__.Font = New Font(key.inFont.Name, CSng(key.inFont.Size * wBairitu), key.inFont.Style, GraphicsUnit.Pixel)
+            c__.Font = New Font(key.inFont.Name, CSng(key.inFont.Size * wBairitu), key.inFont.Style, key.inFont.Unit)
             c__.Visible = key.inVisible
         Next c__
     End Sub

@@ -33,7 +33,7 @@ Partial Public Class f九九ます計算
             inCnt = inCnt + 1
             MyData.inPoint = New Point(cons.Location.X, cons.Location.Y)
             MyData.inSizet = New Size(cons.Size.Width, cons.Size.Height)
-            MyData.inFont = New Font(cons.Font.Name, cons.Font.Size)
+            MyData.inFont = New Font(cons.Font.Name, cons.Font.Size, cons.Font.Style, cons.Font.Unit)
             MyData.inVisible = cons.Visible
             ' Controls stay hidden until Set_Resize has placed them and restores the saved Visible
             ' flag.
@@ -108,8 +108,8 @@ Partial Public Class f九九ます計算
             '位置とサイズをresize処理をする
             cons.Location = New Point(MyData.inPoint.X * Rsu + PointX, MyData.inPoint.Y * Rsu + PointY)
             cons.Size = New Size(MyData.inSizet.Width * Rsu, MyData.inSizet.Height * Rsu)
-            ' The new size is in pixels: the saved font size multiplied by Rsu.
-            cons.Font = New System.Drawing.Font(MyData.inFont.Name, MyData.inFont.Size * Rsu, MyData.inFont.Style, System.Drawing.GraphicsUnit.Pixel)
+            ' The new size is the saved font size multiplied by Rsu, in the saved unit.
+            cons.Font = New System.Drawing.Font(MyData.inFont.Name, MyData.inFont.Size * Rsu, MyData.inFont.Style, MyData.inFont.Unit)
             cons.Visible = MyData.inVisible
         Next
 
