@@ -70,6 +70,7 @@ Partial Public Class f九九トレ
         '*** 電卓　表示 *****
         GcButtonCalculator.Visible = False
         GcButtonDecide.Visible = False
+        GcNum.Enabled = False
         gCalculatorFlg = False
         電卓表示処理(False)
         '********************

@@ -315,6 +315,7 @@ Public Class fすうトレたりないかず
         ' wAnswer.
         wAnswer = CInt(GetRandom(wAnswer, 1, 9))
         GcButtonneNextQ.Visible = False
+        GcNum.Enabled = True
         GcNum.Visible = True
         GcNum.Value = 0
         GcButtonCalculator.Visible = True
@@ -396,6 +397,7 @@ Public Class fすうトレたりないかず
 
         GcButtonCalculator.Visible = False
         GcButtonDecide.Visible = False
+        GcNum.Enabled = False
         gCalculatorFlg = False
         Call 電卓表示処理(False)
 

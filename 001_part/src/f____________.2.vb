@@ -348,6 +348,7 @@ Public Class f演習すうトレたりないかず
         wAnswer = GetRandom(wAnswer, 1, 9)
 
         GcButtonneNextQ.Visible = False
+        AnswerInput.Enabled = True
         AnswerInput.Visible = True
         AnswerInput.Value = 0
 
@@ -445,6 +446,7 @@ Public Class f演習すうトレたりないかず
 
         GcButtonCalculator.Visible = False
         GcButtonDecide.Visible = False
+        AnswerInput.Enabled = False
 
         gCalculatorFlg = False
         電卓表示処理(False)
