@@ -268,6 +268,7 @@ Partial Public Class f演習すうトレともだち
 
     Private Sub GcButtonDecide_Click(sender As Object, e As EventArgs) Handles GcButtonDecide.Click
         NumberDisplay.Select()
+        InputData(_inputCounter)
         チェック処理(_inputCounter)
     End Sub
     Private Sub InputData(wCnt As Integer)
