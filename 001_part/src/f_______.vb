@@ -723,7 +723,6 @@ Public Class fフラッシュ暗算
     End Sub
     Private Sub GcButtonCalculator_Click(sender As Object, e As EventArgs) Handles GcButtonCalculator.Click
         PlaySound(My.Resources.sousa)
-        PlaySound(My.Resources.sousa)
         If gCalculatorFlg = True Then
             gCalculatorFlg = False
         Else
