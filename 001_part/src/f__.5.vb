@@ -268,6 +268,14 @@ Partial Public Class f演習
         wImgHeight = CInt(imgW.Size.Height * ratio)
         g.DrawImage(imgW, 0, 0, wImgWidth, wImgHeight)
         g.Dispose()
+        imgS.Dispose()
+        imgW.Dispose()
+        For Each arr As Image() In {img12, img59, img69, imgTamaK}
+            For Each img As Image In arr
+                If img IsNot Nothing Then img.Dispose()
+            Next
+        Next
+        myIA.Dispose()
 
         ' Each call returns a new bitmap that the caller owns.
         Return pic1

@@ -942,6 +942,13 @@ Public Class fそろばんデータ作成
         End Select
 
         g.Dispose()
+        pic.Dispose()
+        For Each arr As Image() In {pic2, pic3, pic4, pic5, pic6}
+            For Each img As Image In arr
+                If img IsNot Nothing Then img.Dispose()
+            Next
+        Next
+        imgAttrs.Dispose()
         Return imgg
     End Function
     ''' <summary>
