@@ -116,11 +116,12 @@ Public Class PracticeDrillTests
         Wait(50)
         Dim questions = Field(Of Integer(,))(drill, "_monCells")
         Dim box = Field(Of Control)(drill, "NumberDisplay")
+        Field(Of Button)(drill, "GcButtonDecide").PerformClick() ' 決定 with nothing typed is a wrong answer
         TypeAnswer(box, 0)
         For i = 1 To 10
             TypeAnswer(box, 5 - questions(i, 0))
         Next
-        AssertFinished(drill, 3, "2,1,1", "GcLM4")
+        AssertFinished(drill, 3, "2,2,1,1", "GcLM4")
     End Sub
 
     <Fact>
@@ -163,6 +164,7 @@ Public Class PracticeDrillTests
             Pump(Function() box.Visible AndAlso box.Enabled)
             Wait(20)
             TypeAnswer(box, If(i = 0, 0, Field(Of Integer)(drill, "wAnswer")))
+            Assert.False(box.Enabled) ' a checked answer is not sent again
             If i < 9 Then Field(Of Button)(drill, "GcButtonneNextQ").PerformClick()
         Next
         AssertFinished(drill, 21, "2,1,1", "GcLM4")

@@ -9,4 +9,12 @@ Public Class RandomTests
             previous = n
         Next
     End Sub
+
+    <Fact>
+    Public Sub GetRandomGivesTheOnlyNumberOfARangeOfOne()
+        ' a level stored with the same low and high number asks that number again
+        Dim draw = Threading.Tasks.Task.Run(Function() デジそろ.mデジそろ.GetRandom(7, 7, 7))
+        Assert.True(draw.Wait(5000))
+        Assert.Equal(7D, draw.Result)
+    End Sub
 End Class

@@ -116,6 +116,22 @@ Public Class SorobanLessonTests
         CloseAll()
     End Sub
 
+    <Fact>
+    Public Sub ModelWithNoStoredFramesEndsAtOnce()
+        Clear("[演習ﾏｽﾀｰ]", "[演習問題ﾏｽﾀｰ]", "[演習そろばんﾏｽﾀｰ]", "[演習進捗ﾃﾞｰﾀ]")
+        Lesson(1, 1, 1, 11, mcnt:=1) : Sql("INSERT INTO [演習問題ﾏｽﾀｰ] VALUES (1, 1, 1, 1, '12,34,-5', '')")
+        Field(Of Button)(LogIn(), "GcButtonKihon").PerformClick()
+        Field(Of Button)(WaitFor(Of fそろばんLv)(), "GcButtonLv1").PerformClick()
+        Field(Of Button)(WaitFor(Of f演習コンテンツ)(), "LevelButton1").PerformClick()
+        Dim f1 = WaitFor(Of f演習問題1)()
+        Pump(Function() Not Field(Of Timer)(f1, "Timer").Enabled)
+        Answer(f1, "NumberInput", "GcButtonDecideB", 41)
+        Field(Of Button)(f1, "GcButtonModel").PerformClick()
+        Pump(Function() Not Field(Of Control)(f1, "GcButtonModel").Visible)
+        Assert.False(Field(Of Timer)(f1, "SOROTimer").Enabled)
+        CloseAll()
+    End Sub
+
     <Theory>
     <InlineData(0, "f演習")>
     <InlineData(11, "f演習問題1")>

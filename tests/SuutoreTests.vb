@@ -22,11 +22,12 @@ Public Class SuutoreTests
         Dim f = Open(3)
         Start(f)
         Dim box = Field(Of Control)(f, "NumberInput"), grid = Field(Of Integer(,))(f, "_recordGrid")
+        Click(f, "GcButtonDecide") ' 決定 with nothing typed is a wrong answer
         Type(box, 0)
         For m = 1 To 10
             Type(box, 5 - grid(m, 0))
         Next
-        AssertBest(3, "2" & Ones(10))
+        AssertBest(3, "2,2" & Ones(10))
         Assert.All(Field(Of Object())(f, "_guessLabels").Skip(1), Sub(l) Assert.NotNull(l.Image))
         Back(f, 3)
     End Sub
@@ -37,6 +38,7 @@ Public Class SuutoreTests
         Start(f)
         Dim box = Field(Of Control)(f, "GcNum")
         Type(box, 0)
+        Assert.False(box.Enabled) ' a checked answer is not sent again
         For m = 1 To 50
             Click(f, "GcButtonneNextQ")
             Type(box, 10 - Field(Of Integer)(f, "wAnswer"))
