@@ -67,8 +67,8 @@ Partial Public Class f演習問題1
 
         'レベル、タイトルをラベルに表示
         GcLabelLv.Text = "＜" & gTitle & "　レベル" & StrConv(CStr(gMonLv), VbStrConv.Wide) & "＞"
-        GcLabelTitle.Visible = True '#062
-        GcLabelLv.Visible = True '#062
+        GcLabelTitle.Visible = True
+        GcLabelLv.Visible = True
 
         ' 問題情報取得 has already run by now and uses its own local string named mSQL, not this field.
         mSQL = New clSQL
@@ -229,7 +229,6 @@ Partial Public Class f演習問題1
     Private Sub 問題情報取得()
         alMondaiiti = New ArrayList()
 
-        '#067
         Dim Answer As Decimal = 0    '数を入れる変数
         wkAnswer = 0
         Database.Connect_Data()
