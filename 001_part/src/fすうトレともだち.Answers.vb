@@ -170,7 +170,7 @@ Partial Public Class fすうトレともだち
         End If
     End Sub
 
-    Private Sub GcNum_KeyUp(sender As Object, e As KeyEventArgs) Handles NumberInput.KeyUp
+    Private Sub NumberInput_KeyUp(sender As Object, e As KeyEventArgs) Handles NumberInput.KeyUp
         ' Each key release copies the current value into the answer slot; Enter also checks it.
         ' Keys are ignored while wStartFlg is False, which 開始処理 sets before the countdown.
         If wStartFlg Then
@@ -416,12 +416,12 @@ Partial Public Class fすうトレともだち
         End If
     End Sub
 
-    Private Sub BR_Click(sender As Object, e As EventArgs) Handles RightButton.Click
+    Private Sub RightButton_Click(sender As Object, e As EventArgs) Handles RightButton.Click
         wPage += 1
         Call 解答表示()
     End Sub
 
-    Private Sub BL_Click(sender As Object, e As EventArgs) Handles LeftButton.Click
+    Private Sub LeftButton_Click(sender As Object, e As EventArgs) Handles LeftButton.Click
         wPage += -1
         Call 解答表示()
     End Sub

@@ -238,7 +238,7 @@ Public Class fすうトレコンテンツ
         Me.Close()
     End Sub
 
-    Private Sub BLv12_Click(sender As Object, e As EventArgs) Handles LevelButton12.Click
+    Private Sub LevelButton12_Click(sender As Object, e As EventArgs) Handles LevelButton12.Click
 
     End Sub
 

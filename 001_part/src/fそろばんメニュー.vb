@@ -242,7 +242,7 @@ Public Class fそろばんメニュー
 
     End Sub
 
-    Private Sub GcButton_Click(sender As Object, e As EventArgs) Handles GcButtonBack.Click
+    Private Sub GcButtonBack_Click(sender As Object, e As EventArgs) Handles GcButtonBack.Click
         Call PlaySound(My.Resources.sousa)
 
         gMsgKbn = 0

@@ -538,13 +538,13 @@ Partial Public Class f九九ます計算
 
     End Sub
 
-    Private Sub GcNum_KeyUp(sender As Object, e As KeyEventArgs) Handles NumberInput.KeyUp
+    Private Sub NumberInput_KeyUp(sender As Object, e As KeyEventArgs) Handles NumberInput.KeyUp
         ' Each key release copies the current input into the active cell, so the cell shows what
         ' is typed.
         InputData(ProblemIndex)
     End Sub
 
-    Private Sub GcNum_KeyDown(sender As Object, e As KeyEventArgs) Handles NumberInput.KeyDown
+    Private Sub NumberInput_KeyDown(sender As Object, e As KeyEventArgs) Handles NumberInput.KeyDown
 
         If e.KeyCode = Keys.Enter Then
             チェック処理(ProblemIndex)

@@ -366,7 +366,7 @@ Partial Public Class f九九トレ
 
     End Sub
 
-    Private Sub DTtts1_Load(sender As Object, e As EventArgs) Handles Speaker.Load
+    Private Sub Speaker_Load(sender As Object, e As EventArgs) Handles Speaker.Load
 
     End Sub
 
@@ -374,7 +374,7 @@ Partial Public Class f九九トレ
     ''' Input and timing start only when the speech has finished, so listening time is never
     ''' counted.
     ''' </summary>
-    Private Sub DTtts1_EndStream(sender As Object, e As CreateSystem.DTalker.DTtts.EndStreamEventArgs) Handles Speaker.EndStream
+    Private Sub Speaker_EndStream(sender As Object, e As CreateSystem.DTalker.DTtts.EndStreamEventArgs) Handles Speaker.EndStream
         GcShape.Enabled = False
         GcShape.Refresh()
 

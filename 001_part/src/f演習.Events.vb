@@ -170,7 +170,7 @@ Partial Public Class f演習
         入力処理()
     End Sub
 
-    Private Sub GcNum_KeyDown(sender As Object, e As KeyEventArgs) Handles NumberInput.KeyDown
+    Private Sub NumberInput_KeyDown(sender As Object, e As KeyEventArgs) Handles NumberInput.KeyDown
         ' After a correct answer the box is ReadOnly, so Enter cannot grade the answer again.
         If e.KeyCode = Keys.Enter And NumberInput.ReadOnly = False Then
             入力処理()
@@ -199,7 +199,7 @@ Partial Public Class f演習
                 OB_EV_Set(GcButtonneNext, True, True)
                 GcButtonneNext.Focus()
             End If
-            ' This locks the answer once it is correct. GcNum_KeyDown checks this flag.
+            ' This locks the answer once it is correct. NumberInput_KeyDown checks this flag.
             NumberInput.ReadOnly = True
             OB_EV_Set(GcButtonDecide, False, True)
             OB_EV_Set(PicCharacter, False, False)

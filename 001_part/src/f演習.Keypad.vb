@@ -324,7 +324,7 @@ Partial Public Class f演習
     Private Sub GcLabelDebug_Click(ByVal sender As Object, ByVal e As EventArgs) Handles GcLabelDebug.Click
 
     End Sub
-    Private Sub PicOu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CircleMarkPicture.Click
+    Private Sub CircleMarkPicture_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CircleMarkPicture.Click
 
 
     End Sub
@@ -333,7 +333,7 @@ Partial Public Class f演習
 
     End Sub
 
-    Private Sub GcShapeButton1_Click(sender As Object, e As EventArgs) Handles GcButtonneAniNext.Click
+    Private Sub GcButtonneAniNext_Click(sender As Object, e As EventArgs) Handles GcButtonneAniNext.Click
         AniNextFlg = True
     End Sub
 

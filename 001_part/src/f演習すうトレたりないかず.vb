@@ -378,7 +378,7 @@ Public Class f演習すうトレたりないかず
         sw.Start()
 
     End Sub
-    Private Sub GcNum_KeyUp(sender As Object, e As KeyEventArgs) Handles AnswerInput.KeyUp
+    Private Sub AnswerInput_KeyUp(sender As Object, e As KeyEventArgs) Handles AnswerInput.KeyUp
         ' The first key-up after each new question is swallowed. A key released as the question
         ' appears, such as the Enter that pressed the next-question button, therefore cannot
         ' submit the preset answer of 0.
@@ -739,7 +739,7 @@ Public Class f演習すうトレたりないかず
     End Sub
 
 
-    Private Sub GcNum_ValueChanged(sender As Object, e As EventArgs) Handles AnswerInput.ValueChanged
+    Private Sub AnswerInput_ValueChanged(sender As Object, e As EventArgs) Handles AnswerInput.ValueChanged
 
     End Sub
 

@@ -138,7 +138,7 @@ Partial Public Class f演習すうトレともだち
         '初期表示処理
         '-----------------------
         GcLTime.Text = "0.00秒"
-        ' Key input is ignored while this is False. See GcNum_KeyUp.
+        ' Key input is ignored while this is False. See NumberDisplay_KeyUp.
         wStartFlg = False
 
         Select Case gMkbn
@@ -255,7 +255,7 @@ Partial Public Class f演習すうトレともだち
         End If
     End Sub
 
-    Private Sub GcNum_KeyUp(sender As Object, e As KeyEventArgs) Handles NumberDisplay.KeyUp
+    Private Sub NumberDisplay_KeyUp(sender As Object, e As KeyEventArgs) Handles NumberDisplay.KeyUp
         If wStartFlg = False Then
             Exit Sub
         End If

@@ -208,10 +208,10 @@ Partial Public Class f演習すうトレ百ます
     ''' Every key release copies the editor's value into the current cell, so the grid shows the
     ''' answer while it is typed.
     ''' </summary>
-    Private Sub GcNum_KeyUp(sender As Object, e As KeyEventArgs) Handles AnswerInput.KeyUp
+    Private Sub AnswerInput_KeyUp(sender As Object, e As KeyEventArgs) Handles AnswerInput.KeyUp
         Call InputData(_currentQuestion)
     End Sub
-    Private Sub GcNum_KeyDown(sender As Object, e As KeyEventArgs) Handles AnswerInput.KeyDown
+    Private Sub AnswerInput_KeyDown(sender As Object, e As KeyEventArgs) Handles AnswerInput.KeyDown
 
         ' Enter only checks. The cell text was already set by KeyUp of the earlier keys.
         If e.KeyCode = Keys.Enter Then
@@ -512,7 +512,7 @@ Partial Public Class f演習すうトレ百ます
         Call PlaySound(My.Resources.sousa)     '操作音
         Call AnswerInput.Select()
         ' SendKeys types into the focused control, so the editor is selected first. The resulting
-        ' key release copies the value into the cell through GcNum_KeyUp.
+        ' key release copies the value into the cell through AnswerInput_KeyUp.
         SendKeys.SendWait(0)
     End Sub
 

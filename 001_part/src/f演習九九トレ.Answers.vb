@@ -173,7 +173,7 @@ Partial Public Class f演習九九トレ
     ''' <summary>
     ''' Enter is only acted on once wIflg is True. See the note where the flag is cleared.
     ''' </summary>
-    Private Sub GcNum_KeyUp(sender As Object, e As KeyEventArgs) Handles NumberInput.KeyUp
+    Private Sub NumberInput_KeyUp(sender As Object, e As KeyEventArgs) Handles NumberInput.KeyUp
         If wIflg = False Then
             wIflg = True
         Else

@@ -237,7 +237,7 @@ Partial Public Class f演習問題1
     End Sub
 
 
-    Private Sub GcNum_ValueChanged(sender As Object, e As EventArgs) Handles NumberInput.ValueChanged
+    Private Sub NumberInput_ValueChanged(sender As Object, e As EventArgs) Handles NumberInput.ValueChanged
 
     End Sub
 

@@ -87,7 +87,7 @@ Partial Public Class f演習問題1
 
     End Sub
 
-    Private Sub GcNum_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles NumberInput.KeyDown
+    Private Sub NumberInput_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles NumberInput.KeyDown
         ' Enter acts like the decide button, but only while the input is editable.
         If e.KeyCode = Keys.Enter And NumberInput.ReadOnly = False Then
             PlaySound(My.Resources.sousa)

@@ -113,11 +113,11 @@ Partial Public Class f演習問題1
     End Sub
 
     '**************************************************
-    ' 関数名：Sub GcNum_KeyUp()
+    ' 関数名：Sub NumberInput_KeyUp()
     '
     ' 機能　：お手本一時停止キーandお手本再開
     '**************************************************
-    Private Sub GcNum_KeyUp(sender As Object, e As KeyEventArgs) Handles NumberInput.KeyUp
+    Private Sub NumberInput_KeyUp(sender As Object, e As KeyEventArgs) Handles NumberInput.KeyUp
 
         ' Space toggles pause and resume in the same way as the Pause and Restart buttons.
         If e.KeyCode = Keys.Space Then

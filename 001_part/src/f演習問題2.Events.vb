@@ -79,7 +79,7 @@ Partial Public Class f演習問題2
 
     '■演習問題2
 
-    Private Sub f演習問題1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub f演習問題2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Call iniResize()    'すべてのサイズを初期化
         ' The form is maximised before Set_Resize because Set_Resize reads Size.
@@ -116,7 +116,7 @@ Partial Public Class f演習問題2
         Call 表示処理()
     End Sub
 
-    Private Sub GcNum_KeyDown(sender As Object, e As KeyEventArgs) Handles InputNumber.KeyDown
+    Private Sub InputNumber_KeyDown(sender As Object, e As KeyEventArgs) Handles InputNumber.KeyDown
         ' Enter is ignored while InputNumber is read-only.
         If e.KeyCode = Keys.Enter And InputNumber.ReadOnly = False Then
             PlaySound(My.Resources.sousa)

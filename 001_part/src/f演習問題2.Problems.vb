@@ -26,13 +26,13 @@ Partial Public Class f演習問題2
                 mSoroban.OB_EV_Set(GcButtonRestart, False, False)
                 Exit Select
         End Select
-        ' Focus returns to InputNumber so the Space key keeps reaching GcNum_KeyUp and keypad
+        ' Focus returns to InputNumber so the Space key keeps reaching InputNumber_KeyUp and keypad
         ' SendKeys input lands in this box.
         InputNumber.Select()
     End Sub
 
 #Disable Warning BC42105 ' このスコープで値が値を返さない関数のパスがあります
-    Private Sub GcNum_KeyUp(sender As Object, e As KeyEventArgs) Handles InputNumber.KeyUp
+    Private Sub InputNumber_KeyUp(sender As Object, e As KeyEventArgs) Handles InputNumber.KeyUp
 #Enable Warning BC42105 ' このスコープで値が値を返さない関数のパスがあります
         ' Space pauses or resumes the demonstration.
         If e.KeyCode = Keys.Space Then

@@ -119,7 +119,7 @@ Public Class f読上算
         ' = 50, so those controls move 50 px up.
         wY = (GcNum.Location.Y - GcLabelMonS.Location.Y)
     End Sub
-    Private Sub f読上算v_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub f読上算_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' iniResize must run before the form is maximized, because alData(0) has to hold the
         ' design size that Set_Resize centres against.
         Call iniResize()
