@@ -1,7 +1,7 @@
 #!/bin/bash
 # Stands in for the SQL Server the program talks to: starts Debian's MariaDB on 127.0.0.1 (port DB_PORT,
 # default 3306) with a data folder of its own (DB_DIR, default .db/ in the repository, git-ignored),
-# creates the database and user of the program's connection string, loads 001_part/db/schema.sql when the
+# creates the database and user of the program's connection string, loads デジそろ/db/schema.sql when the
 # database is new, and writes the rows a start and a login need.
 #   stubs/db/start.sh [version]   version = KAN_Version1, the built assembly version (or env APP_VERSION)
 #   stubs/db/start.sh stop
@@ -36,7 +36,7 @@ fi
 
 if [ -z "$(sql -N -e "SHOW DATABASES LIKE 'DigiSoro'")" ]; then
     sql -e "CREATE DATABASE DigiSoro CHARACTER SET utf8mb4"
-    sql DigiSoro <"$root/001_part/db/schema.sql"
+    sql DigiSoro <"$root/デジそろ/db/schema.sql"
 fi
 sql DigiSoro <<EOF
 CREATE USER IF NOT EXISTS 'DigiSoro'@'%' IDENTIFIED BY '<password>';
