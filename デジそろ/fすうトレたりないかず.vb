@@ -41,26 +41,26 @@ Public Class fすうトレたりないかず
         key.inSizet = New Size(Me.Size.Width, Me.Size.Height)
         alData.Add(key)
 
-        Dim c__ As Control    'その子のコントロールも調べたい
+        Dim ctl As Control    'その子のコントロールも調べたい
 
-        For Each c__ In all
-            Console.WriteLine(c__.Name + c__.Location.X.ToString())
+        For Each ctl In all
+            Console.WriteLine(ctl.Name + ctl.Location.X.ToString())
 
             'カウンタ加算、keyクラスに代入
             inCnt += 1
-            key.inPoint = New Point(c__.Location.X, c__.Location.Y)
-            key.inSizet = New Size(c__.Size.Width, c__.Size.Height)
-            key.inFont = New Font(c__.Font.Name, c__.Font.Size, c__.Font.Style, c__.Font.Unit)
+            key.inPoint = New Point(ctl.Location.X, ctl.Location.Y)
+            key.inSizet = New Size(ctl.Size.Width, ctl.Size.Height)
+            key.inFont = New Font(ctl.Font.Name, ctl.Font.Size, ctl.Font.Style, ctl.Font.Unit)
             ' The control's own visibility is saved and then the control is hidden. Set_Resize
             ' restores the saved value, so nothing shows before the first layout pass.
-            key.inVisible = c__.Visible
+            key.inVisible = ctl.Visible
 
             'visibleをデフォルト値にする
-            c__.Visible = False
+            ctl.Visible = False
 
             'keyを追加
             alData.Add(key)
-        Next c__
+        Next ctl
 
         'キー情報読み込み
         key = CType(alData(0), key)
@@ -72,10 +72,10 @@ Public Class fすうトレたりないかず
     Public Function GetAllControls(ByVal top As Control) As Control()
         'すべてのコントロールを返す
         Dim controls As New ArrayList()
-        For Each c__ As Control In top.Controls
-            controls.Add(c__)
-            controls.AddRange(GetAllControls(c__))
-        Next c__
+        For Each ctl As Control In top.Controls
+            controls.Add(ctl)
+            controls.AddRange(GetAllControls(ctl))
+        Next ctl
         Return DirectCast(controls.ToArray(GetType(Control)), Control())
     End Function
     Private Sub Set_Resize()
@@ -104,19 +104,19 @@ Public Class fすうトレたりないかず
             wBairitu = xBairitu
             wMarginy = (Me.Size.Height - (key.inSizet.Height * wBairitu)) / 2
         End If
-        Dim c__ As Control    'その子のコントロールも調べたい
-        For Each c__ In all
+        Dim ctl As Control    'その子のコントロールも調べたい
+        For Each ctl In all
             'カウンタ加算、keyクラスに代入
             inCnt += 1
             ' inCnt is incremented before the read, so control k picks entry k and skips the
             ' window entry at 0.
             key = CType(alData(inCnt), key)
 
-            c__.Location = New Point(CInt(key.inPoint.X * wBairitu + wMarginX), CInt(key.inPoint.Y * wBairitu + wMarginy))
-            c__.Size = New Size(CInt(key.inSizet.Width * wBairitu), CInt(key.inSizet.Height * wBairitu))
-            c__.Font = New Font(key.inFont.Name, CSng(key.inFont.Size * wBairitu), key.inFont.Style, key.inFont.Unit)
-            c__.Visible = key.inVisible
-        Next c__
+            ctl.Location = New Point(CInt(key.inPoint.X * wBairitu + wMarginX), CInt(key.inPoint.Y * wBairitu + wMarginy))
+            ctl.Size = New Size(CInt(key.inSizet.Width * wBairitu), CInt(key.inSizet.Height * wBairitu))
+            ctl.Font = New Font(key.inFont.Name, CSng(key.inFont.Size * wBairitu), key.inFont.Style, key.inFont.Unit)
+            ctl.Visible = key.inVisible
+        Next ctl
     End Sub
 #End Region
 

@@ -52,20 +52,20 @@ Public Class fすうトレ十ます
         ' down by (1200-540*2)/2=60 pixels.
         Dim cx As Double = Size.Width / 960
         Dim cy As Double = Size.Height / 540
-        Dim ch As Double = 0
-        Dim cw As Double = 0
+        Dim marginX As Double = 0
+        Dim marginY As Double = 0
         Dim c As Double
         If cx > cy Then
             c = cy
-            ch = (Size.Width - (p.inSizet.Width * c)) / 2
+            marginX = (Size.Width - (p.inSizet.Width * c)) / 2
         Else
             c = cx
-            cw = (Size.Height - (p.inSizet.Height * c)) / 2
+            marginY = (Size.Height - (p.inSizet.Height * c)) / 2
         End If
         For Each a As System.Windows.Forms.Control In all
             inCnt += 1
             p = alData(inCnt)
-            a.Location = New Point(CInt(p.inPoint.X * c + ch), CInt(p.inPoint.Y * c + cw))
+            a.Location = New Point(CInt(p.inPoint.X * c + marginX), CInt(p.inPoint.Y * c + marginY))
             a.Size = New Size(CInt(p.inSizet.Width * c), CInt(p.inSizet.Height * c))
             a.Font = New System.Drawing.Font(p.inFont.Name, CSng(p.inFont.Size * c), p.inFont.Style, p.inFont.Unit)
             a.Visible = p.inVisible
