@@ -2,7 +2,7 @@ Imports GrapeCity.Win.Buttons
 
 Public Class NumberSearch5Form
 
-    Private Structure key
+    Private Structure ControlLayout
         Public inPoint As Point
         Public inSizet As Size
         Public inFont As Font
@@ -16,7 +16,7 @@ Public Class NumberSearch5Form
         all = GetAllControls(Me)
         'ArrayList作成
         alData = New ArrayList
-        Dim beforeData As key
+        Dim beforeData As ControlLayout
         inCnt = 0
         'フォームの大きさを記録
         beforeData.inSizet = New Size(Me.Size.Width, Me.Size.Height)
@@ -32,7 +32,7 @@ Public Class NumberSearch5Form
             ctrl.Visible = False
             alData.Add(beforeData)
         Next
-        beforeData = CType(alData(0), key)
+        beforeData = CType(alData(0), ControlLayout)
     End Sub
     ''' <summary>
     ''' Depth-first, parent before children. It is called once, so both resize passes walk the same
@@ -56,7 +56,7 @@ Public Class NumberSearch5Form
     Private Sub Set_Resize()
         Dim resizeXY As Double, resizeX As Double, resizeY As Double
         Dim startX As Double = 0, startY As Double = 0
-        Dim wk As key
+        Dim wk As ControlLayout
         '各コントロールをリサイズする'
         inCnt = 0
         wk = alData(inCnt)

@@ -5,7 +5,7 @@ Imports GrapeCity.Win.Editors
 Public Class fすうトレたりないかず
 #Region "フォーム変数定義ここから"
     'テーブル配置用メンバー変数
-    Private Structure key
+    Private Structure ControlLayout
         Public inPoint As Point        'Location
         Public inSizet As Size         'Size
         Public inFont As Font          'フォントだって？
@@ -36,7 +36,7 @@ Public Class fすうトレたりないかず
         inCnt = 0
 
         'keyTB()に初期のデータを保持
-        Dim key As key
+        Dim key As ControlLayout
         'ウィンドウサイズ
         key.inSizet = New Size(Me.Size.Width, Me.Size.Height)
         alData.Add(key)
@@ -63,7 +63,7 @@ Public Class fすうトレたりないかず
         Next ctl
 
         'キー情報読み込み
-        key = CType(alData(0), key)
+        key = CType(alData(0), ControlLayout)
     End Sub
     ''' <summary>
     ''' Returns every control depth-first, each parent before its children. Set_Resize relies on
@@ -81,10 +81,10 @@ Public Class fすうトレたりないかず
     Private Sub Set_Resize()
         inCnt = 0
         'キー情報読み込み
-        Dim key As key
+        Dim key As ControlLayout
         ' Entry 0 of alData is the window size stored by iniResize. Entry n is the n-th control of
         ' all, so both lists must be built in the same pass and never reordered.
-        key = CType(alData(inCnt), key)
+        key = CType(alData(inCnt), ControlLayout)
 
         Dim xBairitu, yBairitu, wBairitu As Double
         Dim wMarginX, wMarginy As Double
@@ -110,7 +110,7 @@ Public Class fすうトレたりないかず
             inCnt += 1
             ' inCnt is incremented before the read, so control k picks entry k and skips the
             ' window entry at 0.
-            key = CType(alData(inCnt), key)
+            key = CType(alData(inCnt), ControlLayout)
 
             ctl.Location = New Point(CInt(key.inPoint.X * wBairitu + wMarginX), CInt(key.inPoint.Y * wBairitu + wMarginy))
             ctl.Size = New Size(CInt(key.inSizet.Width * wBairitu), CInt(key.inSizet.Height * wBairitu))

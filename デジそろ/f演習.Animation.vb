@@ -15,7 +15,7 @@ Partial Public Class f演習
     ''' <summary>
     ''' 主に画面ｵﾌﾞｼﾞｪｸﾄのプロパティにセットする値を格納する構造体
     ''' </summary>
-    Private Structure key
+    Private Structure ControlLayout
         Dim inPoint As Point
         Dim inSizet As Size
         Dim inFont As Font

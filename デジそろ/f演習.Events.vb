@@ -9,7 +9,7 @@ Partial Public Class f演習
         inCnt = 0
         ' Entry 0 of alData holds the size of the base layout, which is used to centre the scaled
         ' controls.
-        Dim c As key = If(alData.Item(inCnt) Is Nothing, New key, alData.Item(inCnt))
+        Dim c As ControlLayout = If(alData.Item(inCnt) Is Nothing, New ControlLayout, alData.Item(inCnt))
 
         Dim wRitu1 As Double
         wRitu1 = (Me.Size.Width / 960)
@@ -33,7 +33,7 @@ Partial Public Class f演習
 
             ' inCnt is raised before the lookup, so control k of all uses alData(k + 1). alData
             ' must hold one more entry than all, and both must keep the same order.
-            Dim c1 As key = If(alData.Item(inCnt) Is Nothing, New key, alData.Item(inCnt))
+            Dim c1 As ControlLayout = If(alData.Item(inCnt) Is Nothing, New ControlLayout, alData.Item(inCnt))
             ctl.Location = New System.Drawing.Point(CInt(c1.inPoint.X * wRitu + w0), CInt(c1.inPoint.Y * wRitu + h0))
             ' Controls tagged NoSize keep their current size and only move.
             If c1.inTag = "NoSize" Then

@@ -51,7 +51,7 @@ Partial Public Class f演習
         All = GetAllControls(Me)
         alData = New ArrayList()
         inCnt = 0
-        Dim tmp1 As New key()
+        Dim tmp1 As New ControlLayout()
         ' Only the size is set for the form entry; its point, font, visibility and tag are left
         ' unset.
         tmp1.inSizet = New System.Drawing.Size(Me.Size.Width, Me.Size.Height)
