@@ -943,11 +943,7 @@ Public Class fそろばんデータ作成
 
         g.Dispose()
         pic.Dispose()
-        For Each arr As Image() In {pic2, pic3, pic4, pic5, pic6}
-            For Each img As Image In arr
-                If img IsNot Nothing Then img.Dispose()
-            Next
-        Next
+        DisposeImages(pic2) : DisposeImages(pic3) : DisposeImages(pic4) : DisposeImages(pic5) : DisposeImages(pic6)
         imgAttrs.Dispose()
         Return imgg
     End Function

@@ -374,10 +374,4 @@ Partial Public Class f演習
 
     End Sub
 
-    Private Shared Sub DisposeImages(ByVal ParamArray imgs As Image())
-        For Each im As Image In imgs
-            If im IsNot Nothing Then im.Dispose()
-        Next
-    End Sub
-
 End Class

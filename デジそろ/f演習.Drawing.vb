@@ -270,11 +270,7 @@ Partial Public Class f演習
         g.Dispose()
         imgS.Dispose()
         imgW.Dispose()
-        For Each arr As Image() In {img12, img59, img69, imgTamaK}
-            For Each img As Image In arr
-                If img IsNot Nothing Then img.Dispose()
-            Next
-        Next
+        DisposeImages(img12) : DisposeImages(img59) : DisposeImages(img69) : DisposeImages(imgTamaK)
         myIA.Dispose()
 
         ' Each call returns a new bitmap that the caller owns.

@@ -233,11 +233,7 @@ Partial Public Class f演習問題1
         End Select
         OBg.Dispose()
         Soroban.Dispose()
-        For Each arr As Image() In {yubibmp, komokubmp, uekomokubmp, tamabmp}
-            For Each img As Image In arr
-                If img IsNot Nothing Then img.Dispose()
-            Next
-        Next
+        DisposeImages(yubibmp) : DisposeImages(komokubmp) : DisposeImages(uekomokubmp) : DisposeImages(tamabmp)
         IA.Dispose()
         Return OBbmp
 

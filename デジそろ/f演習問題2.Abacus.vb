@@ -286,11 +286,7 @@ Partial Public Class f演習問題2
 
         Snap.Dispose()
         Soroban.Dispose()
-        For Each arr As Image() In {YOKOB, Jewel, KAI, TOJI, YOKO}
-            For Each img As Image In arr
-                If img IsNot Nothing Then img.Dispose()
-            Next
-        Next
+        DisposeImages(YOKOB) : DisposeImages(Jewel) : DisposeImages(KAI) : DisposeImages(TOJI) : DisposeImages(YOKO)
         IA.Dispose()
 
         ' The caller owns the returned bitmap. Its Graphics is already disposed.

@@ -1246,4 +1246,11 @@ Module mSoroban
         wConb.SelectedIndex = 0
 
     End Sub
+    ''' <summary>Disposes the images that a drawing call loaded; Nothing entries are skipped.</summary>
+    Public Sub DisposeImages(ByVal ParamArray imgs As Image())
+        For Each im As Image In imgs
+            If im IsNot Nothing Then im.Dispose()
+        Next
+    End Sub
+
 End Module
