@@ -32,6 +32,20 @@ Public Class SuutoreTests
         Back(f, 3)
     End Sub
 
+    ''' <summary>A round whose log row is gone when it ends is not taken as written: its answers are kept.</summary>
+    <Fact>
+    Public Sub FinishedRoundKeepsItsAnswersWhenItsLogRowIsGone()
+        Dim f = Open(3)
+        Start(f)
+        Sql("DELETE FROM [Log明細ﾃﾞｰﾀ] WHERE LOG_Uid = 'u001' AND LOG_Sccd = 3")
+        Dim box = Field(Of Control)(f, "NumberInput"), grid = Field(Of Integer(,))(f, "_recordGrid")
+        For m = 1 To 10
+            Type(box, 5 - grid(m, 0))
+        Next
+        Assert.Equal(Ones(10).Substring(1), mデジそろ.gLOG_Data)
+        CloseAll()
+    End Sub
+
     <Fact>
     Public Sub MissingCountWantsTenMinusTheDotsFiftyTimes()
         Dim f = Open(6)

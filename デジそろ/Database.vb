@@ -183,7 +183,8 @@ TB_Insert_ERR:
         Dim DS = New DataSet(Tb)
 
         ' SQL must select the row to change, with its key columns. Only the first returned row is
-        ' updated, and an empty result ends in the error message.
+        ' updated. A failure, an empty result included, shows its message and is raised again, so
+        ' that the caller can roll its transaction back.
         Dim cmd = New OleDbCommand(SQL, scn)
         cmd.Transaction = Tran
         Dim da = New OleDbDataAdapter(cmd)
@@ -203,6 +204,7 @@ TB_Insert_ERR:
 
 TB_Update_ERR:
         MessageBox.Show(Err.Description)
+        Err.Raise(Err.Number, Err.Source, Err.Description)
     End Sub
 
 
