@@ -793,7 +793,7 @@ Public Class fそろばんデータ作成
             ' With no marker (0) or a marker code above 100, beads that differ between gTama and
             ' gTamaB use 珠小_グリーン. Marker codes 1 to 100 draw every bead with the normal image.
             If wkGcd = 0 Or wkGcd > 100 Then
-                If gTama(i, iii) = gTamaB(i, iii) Then
+                If gTama(i, 5) = gTamaB(i, 5) Then
                     g.DrawImage(pic6(1), x, y, w, h)      'そろばん珠を表示
                 Else
                     g.DrawImage(pic6(2), x, y, w, h)      'そろばん珠を表示

@@ -110,7 +110,7 @@ Partial Public Class f演習
                 Y = CInt((wSokoY + 25) * dblH)
             End If
             If wkGcd = 0 Or wkGcd > 100 Then
-                If gTama(i, j) = gTamaB(i, j) Then
+                If gTama(i, 5) = gTamaB(i, 5) Then
                     g.DrawImage(img珠(1), X, Y, iwkM, iwkN)
                 Else
                     g.DrawImage(img珠(2), X, Y, iwkM, iwkN)

@@ -92,7 +92,7 @@ Partial Public Class f演習
             ' With wkGcd = 0, a bead is drawn green where gTama and gTamaB differ. Otherwise both
             ' kind indexes stay 1 here, so every bead uses the normal image.
             If wkGcd = 0 Then
-                If gTama(ii, i) = gTamaB(ii, i) Then
+                If gTama(ii, 5) = gTamaB(ii, 5) Then
                     g.DrawImage(imgTamaK(1), wX, wY, wImgWidth, wImgHeight)
                 Else
                     g.DrawImage(imgTamaK(2), wX, wY, wImgWidth, wImgHeight)

@@ -102,7 +102,7 @@ Partial Public Class f演習問題1
             End If
             ' Any nonzero wkGcd draws every bead with the normal image, with no change marking.
             If wkGcd = 0 Then
-                If gTama(w_j, soutoU) = gTamaB(w_j, soutoU) Then
+                If gTama(w_j, 5) = gTamaB(w_j, 5) Then
                     OBg.DrawImage(tamabmp(1), gx, gy, wwWidth, wwHeight)
                 Else
                     OBg.DrawImage(tamabmp(2), gx, gy, wwWidth, wwHeight)

@@ -110,7 +110,7 @@ Partial Public Class f演習問題2
             ' With wkGcd 0 or above 100, beads that differ from the gTamaB snapshot are drawn
             ' green. For 1 to 100 every bead uses YOKOB(1), because sw and jY stay 1.
             If wkGcd = 0 Or wkGcd > 100 Then
-                If mデジそろ.gTama(i, X) = mデジそろ.gTamaB(i, X) Then
+                If mデジそろ.gTama(i, 5) = mデジそろ.gTamaB(i, 5) Then
                     '' デフォルトは「開いている」状態なので、mデジそろ.gTama(i,j) と  mデジそろ.gTamaB(i,j) がイコールならば、
                     '' それはデフォルト状態、もしくはユーザーの直接操作であってプログラムの処理ではない。
                     Call Snap.DrawImage(YOKOB(1), iX, iY, wp, wi)
